@@ -1,0 +1,44 @@
+Imports System.Threading
+Imports System.Net.Mail
+Imports System.Net
+
+Friend Class MailSender
+    Public Event Finish(ByVal sender As MailSender)
+
+    Private Shared n0 As Integer
+    Private n1 As Integer
+    Private sc As SynchronizationContext
+    Private veMail As MailMessage
+    Private iServername As String
+    Private iPort As Integer
+    Private iUsername As String
+    Private iPassword As String
+    ReadOnly Property ID As String
+        Get
+            Return n1.ToString
+        End Get
+    End Property
+    ReadOnly Property Email As MailMessage
+        Get
+            Return veMail
+        End Get
+    End Property
+    Sub Work()
+        Dim smCurClient As SmtpClient
+        Dim smClient As SmtpClient
+
+        Thread.Sleep(2000)
+        smClient = New SmtpClient(iServername, iPort)
+        smCurClient = smClient
+        smCurClient.Credentials = New NetworkCredential(iUsername, iPassword)
+        smCurClient.DeliveryMethod = SmtpDeliveryMethod.Network
+        smCurClient.EnableSsl = False
+        smCurClient.Send(veMail)
+        smCurClient = Nothing
+        sc.Post(AddressOf OnFinish, Nothing)
+    End Sub
+    Private Sub OnFinish(ByVal state As Object)
+        RaiseEvent Finish(Me)
+    End Sub
+
+End Class

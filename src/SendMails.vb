@@ -1,0 +1,74 @@
+Imports System.Threading
+Imports System.Net.Mail
+
+Public Class SendMails
+    ' number of threads to use
+    Private ReadOnly NUMBER_OF_THREADS As Integer
+    'Storage for the mails
+    Private q As Queue(Of MailSender)
+    'Number of threads being used at the moment
+    Private n As Integer
+    'total number of mails being handled
+    Private vTotalMails As Decimal
+    'number of completed mails
+    Private vCompletedMails As Decimal
+    ''' <summary>
+    '''     Adds an e-mail to the queue to be sent
+    ''' </summary>
+    Public Sub AddNewMail(ByVal Mail As MailMessage, ByVal ServerName As String, ByVal Port As Integer, ByVal Username As String, ByVal Password As String)
+        vTotalMails += 1
+        q.Enqueue(New MailSender(Mail, ServerName, Port, Username, Password))
+        Call ManageQueue()
+    End Sub
+    ''' <summary>
+    '''     Number of mails that have been sent
+    ''' </summary>
+    Public ReadOnly Property CompletedMails() As Decimal
+        Get
+            Return (vCompletedMails)
+        End Get
+    End Property
+    ''' <summary>
+    '''     Percent of mails that have been sent so far
+    ''' </summary>
+    Public ReadOnly Property CompletedMailsPercent() As Integer
+        Get
+            If vTotalMails = 0 Then Return (0)
+            Return (Convert.ToInt32((vCompletedMails * 100) / vTotalMails))
+        End Get
+    End Property
+    ''' <summary>
+    '''     Returns the total number of e-mails being handled so far
+    ''' </summary>
+    Public ReadOnly Property TotalMails() As Decimal
+        Get
+            Return (vTotalMails)
+        End Get
+    End Property
+    ''' <summary>
+    '''     Sends E-mails as threads become available
+    ''' </summary>
+    Private Sub ManageQueue()
+        Dim Mailer As MailSender
+        If n >= NUMBER_OF_THREADS Or q.Count <= 0 Then Exit Sub
+        ' keep track of the number of open threads
+        n += 1
+        ' get the next item
+        Mailer = q.Dequeue
+        ' handle the finish event
+        AddHandler Mailer.Finish, AddressOf ThreadFinished
+        ' create a new thread and assign it the mail sender
+        Dim t As New Thread(AddressOf Mailer.Work)
+        ' start the thread
+        t.Start()
+    End Sub
+    ''' <summary>
+    '''     A sending thread has finished, update the completed count and change the number
+    '''     of running threads
+    ''' </summary>
+    Private Sub ThreadFinished(ByVal sender As MailSender)
+        vCompletedMails += 1
+        n = n - 1
+        Call ManageQueue()
+    End Sub
+End Class

@@ -1,0 +1,17 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region " Variables "
+
+    Private Enum ActionConstants As Byte
+        ''' <summary>
+        ''' Zero is the default, so an unset ActionConstants field reads NoAction.
+        ''' </summary>
+        NoAction = 0
+        Sending_Emails = 1
+        Receiving_Emails = 2
+    End Enum
+
+#End Region
+
+End Class
