@@ -183,4 +183,14 @@ Partial Friend NotInheritable Class License
 
     End Class
 
+    ''' <summary>
+    ''' True once a valid licence has been read. This program ships no licence data and knows no
+    ''' licence format, so the reader finds none and the program runs as the demo version.
+    ''' </summary>
+    Friend Shared IsLicensed As Boolean
+
+    Friend Shared Sub ReadLicenseInformation(ByVal ShowMessage As Boolean)
+        IsLicensed = False
+    End Sub
+
 End Class

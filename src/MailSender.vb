@@ -13,6 +13,17 @@ Friend Class MailSender
     Private iPort As Integer
     Private iUsername As String
     Private iPassword As String
+    Private vError As Exception
+    Sub New(ByVal Mail As MailMessage, ByVal ServerName As String, ByVal Port As Integer, ByVal Username As String, ByVal Password As String)
+        n0 += 1
+        n1 = n0
+        veMail = Mail
+        iServername = ServerName
+        iPort = Port
+        iUsername = Username
+        iPassword = Password
+        sc = If(SynchronizationContext.Current, New SynchronizationContext)
+    End Sub
     ReadOnly Property ID As String
         Get
             Return n1.ToString
@@ -21,6 +32,14 @@ Friend Class MailSender
     ReadOnly Property Email As MailMessage
         Get
             Return veMail
+        End Get
+    End Property
+    ''' <summary>
+    '''     The error that stopped this mail, Nothing once it is sent
+    ''' </summary>
+    ReadOnly Property [Error] As Exception
+        Get
+            Return vError
         End Get
     End Property
     Sub Work()
@@ -33,7 +52,11 @@ Friend Class MailSender
         smCurClient.Credentials = New NetworkCredential(iUsername, iPassword)
         smCurClient.DeliveryMethod = SmtpDeliveryMethod.Network
         smCurClient.EnableSsl = False
-        smCurClient.Send(veMail)
+        Try
+            smCurClient.Send(veMail)
+        Catch ex As Exception
+            vError = ex
+        End Try
         smCurClient = Nothing
         sc.Post(AddressOf OnFinish, Nothing)
     End Sub

@@ -12,6 +12,12 @@ Public Class SendMails
     Private vTotalMails As Decimal
     'number of completed mails
     Private vCompletedMails As Decimal
+    'messages of the mails that could not be sent
+    Private vErrors As New List(Of String)
+    Public Sub New(ByVal Threads As Integer)
+        NUMBER_OF_THREADS = Threads
+        q = New Queue(Of MailSender)
+    End Sub
     ''' <summary>
     '''     Adds an e-mail to the queue to be sent
     ''' </summary>
@@ -35,6 +41,14 @@ Public Class SendMails
         Get
             If vTotalMails = 0 Then Return (0)
             Return (Convert.ToInt32((vCompletedMails * 100) / vTotalMails))
+        End Get
+    End Property
+    ''' <summary>
+    '''     The errors of the mails that could not be sent
+    ''' </summary>
+    Public ReadOnly Property Errors() As List(Of String)
+        Get
+            Return vErrors
         End Get
     End Property
     ''' <summary>
@@ -68,6 +82,7 @@ Public Class SendMails
     ''' </summary>
     Private Sub ThreadFinished(ByVal sender As MailSender)
         vCompletedMails += 1
+        If sender.Error IsNot Nothing Then vErrors.Add(sender.Error.Message)
         n = n - 1
         Call ManageQueue()
     End Sub

@@ -100,4 +100,116 @@ Partial Public NotInheritable Class Trans
     End Sub
 #End Region
 
+    Public Enum LanguageDefinitions
+        DE
+        EN
+        ZH_CN
+        ZH_TW
+        JP
+        KR
+        ES
+        FR
+        IT
+        GR
+        PT
+        RU
+        NL
+    End Enum
+
+    Private ReadOnly Translations As New Dictionary(Of String, String)
+
+    Public Sub New(ByVal Language As LanguageDefinitions)
+        Select Case Language
+            Case LanguageDefinitions.DE : LoadDE()
+            Case LanguageDefinitions.ZH_TW : LoadZH_TW()
+            Case LanguageDefinitions.JP : LoadJP()
+            Case LanguageDefinitions.KR : LoadKR()
+            Case LanguageDefinitions.ES : LoadES()
+            Case LanguageDefinitions.FR : LoadFR()
+            Case LanguageDefinitions.IT : LoadIT()
+            Case LanguageDefinitions.GR : LoadGR()
+            Case LanguageDefinitions.PT : LoadPT()
+            Case LanguageDefinitions.NL : LoadNL()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Returns the text of Key in the loaded language; a key the language has no text (or an
+    ''' empty one) for is returned as it is.
+    ''' </summary>
+    Public Function GetTranslation(ByVal Key As String) As String
+        Dim Text As String = Nothing
+        If Key Is Nothing OrElse Not Translations.TryGetValue(Key, Text) OrElse Text = "" Then
+            Return Key
+        End If
+        Return Text
+    End Function
+
+    ''' <summary>
+    ''' As GetTranslation(Key), with each placeholder Values(i) replaced by Values(i + 1).
+    ''' </summary>
+    Public Function GetTranslation(ByVal Key As String, ByVal Values() As String) As String
+        Dim Text As String = GetTranslation(Key)
+        For i As Integer = 0 To UBound(Values) - 1 Step 2
+            Text = Replace(Text, Values(i), Values(i + 1))
+        Next
+        Return Text
+    End Function
+
+    ''' <summary>
+    ''' The culture name of Language: with its country when FullCulture is set (e.g. de-DE), else
+    ''' the language alone (de); the Chinese languages always keep their country.
+    ''' </summary>
+    Public Shared Function LanguageDefinition2CultureLanguage(ByVal Language As LanguageDefinitions, ByVal FullCulture As Boolean) As String
+        Dim Culture As String = New String() {"de-DE", "en-US", "zh-CN", "zh-TW", "ja-JP", "ko-KR", "es-ES", "fr-FR", "it-IT", "el-GR", "pt-PT", "ru-RU", "nl-NL"}(Language)
+        If FullCulture OrElse Culture.StartsWith("zh") Then Return Culture
+        Return Culture.Substring(0, 2)
+    End Function
+
+    Private Shared Sub AddTranslation(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        Table.Translations(Key) = Text
+    End Sub
+
+    Private Shared Sub AddTrans(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        AddTranslation(Table, Key, Text)
+    End Sub
+
+    Private Sub AddTrans(ByVal Key As String, ByVal Text As String)
+        AddTranslation(Me, Key, Text)
+    End Sub
+
+    Private Shared Sub addTran(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        AddTranslation(Table, Key, Text)
+    End Sub
+
+    Private Shared Sub AddToList(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        AddTranslation(Table, Key, Text)
+    End Sub
+
+    Private Shared Sub AddText(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        AddTranslation(Table, Key, Text)
+    End Sub
+
+    Private Shared Sub boh(ByVal Table As Trans, ByVal Key As String, ByVal Text As String)
+        AddTranslation(Table, Key, Text)
+    End Sub
+
+    ' The flow predicates of the obfuscated Load* methods: these values walk every state that
+    ' adds a text, each once.
+    Private Shared Function CheckFlowA() As Boolean
+        Return True
+    End Function
+
+    Private Shared Function CheckFlowB() As Boolean
+        Return False
+    End Function
+
+    Private Shared Function bne() As Boolean
+        Return True
+    End Function
+
+    Private Shared Function bnf() As Boolean
+        Return False
+    End Function
+
 End Class

@@ -1,8 +1,8 @@
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents txtHTML As System.Windows.Forms.TextBox
-    Friend WithEvents lblHTML As System.Windows.Forms.Label
+    Friend WithEvents txtHtmlBody As System.Windows.Forms.TextBox
+    Friend WithEvents lblHtmlBody As System.Windows.Forms.Label
     Friend WithEvents TabPgSMTPSettings As System.Windows.Forms.TabPage
     Friend WithEvents txtSMTPPassword As System.Windows.Forms.TextBox
     Friend WithEvents lblSMTPPassword As System.Windows.Forms.Label

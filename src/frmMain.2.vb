@@ -171,21 +171,21 @@ Partial Public Class frmMain
         'mnuFile
         '
         Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileLanguage, Me.mnuFileExit})
-        Me.mnuFile.Name = ""
+        Me.mnuFile.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUARgBJAEwARQA=")
         Me.mnuFile.Size = New System.Drawing.Size(44, 20)
         Me.mnuFile.Text = ""
         '
         'mnuFileLanguage
         '
         Me.mnuFileLanguage.Image = GetWorldImage()
-        Me.mnuFileLanguage.Name = ""
+        Me.mnuFileLanguage.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUARgBJAEwARQBMAEEATgBHAFUAQQBHAEUA")
         Me.mnuFileLanguage.Size = New System.Drawing.Size(159, 22)
         Me.mnuFileLanguage.Text = ""
         '
         'mnuFileExit
         '
         Me.mnuFileExit.Image = GetDoorOpenImage()
-        Me.mnuFileExit.Name = ""
+        Me.mnuFileExit.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUARgBJAEwARQBFAFgASQBUAA==")
         Me.mnuFileExit.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
         Me.mnuFileExit.Size = New System.Drawing.Size(159, 22)
         Me.mnuFileExit.Text = NativeLibraryLoader.DecodeBase64Text("JgBCAGUAZQBuAGQAZQBuAA==")
@@ -193,21 +193,21 @@ Partial Public Class frmMain
         'mnuProfiles
         '
         Me.mnuProfiles.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuProfilesLoad, Me.mnuProfilesCreate, Me.mnuProfilesSave, Me.mnuProfilesSaveAs, Me.mnuProfilesRename, Me.mnuProfilesUpdate, Me.mnuProfileSeparator1, Me.mnuProfilesDelete})
-        Me.mnuProfiles.Name = ""
+        Me.mnuProfiles.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAA==")
         Me.mnuProfiles.Size = New System.Drawing.Size(43, 20)
         Me.mnuProfiles.Text = ""
         '
         'mnuProfilesLoad
         '
         Me.mnuProfilesLoad.Image = GetPageGoImage()
-        Me.mnuProfilesLoad.Name = ""
+        Me.mnuProfilesLoad.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAEwATwBBAEQA")
         Me.mnuProfilesLoad.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesLoad.Text = ""
         '
         'mnuProfilesCreate
         '
         Me.mnuProfilesCreate.Image = GetPageAddImage()
-        Me.mnuProfilesCreate.Name = ""
+        Me.mnuProfilesCreate.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAEMAUgBFAEEAVABFAA==")
         Me.mnuProfilesCreate.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         Me.mnuProfilesCreate.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesCreate.Text = NativeLibraryLoader.DecodeBase64Text("JgBFAHIAcwB0AGUAbABsAGUAbgA=")
@@ -215,7 +215,7 @@ Partial Public Class frmMain
         'mnuProfilesSave
         '
         Me.mnuProfilesSave.Image = GetPageSaveIcon()
-        Me.mnuProfilesSave.Name = NativeLibraryLoader.DecodeBase64Text("bQBuAHUAUAByAG8AZgBpAGwAZQBzAFMAYQB2AGUA")
+        Me.mnuProfilesSave.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAFMAQQBWAEUA")
         Me.mnuProfilesSave.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.mnuProfilesSave.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesSave.Text = NativeLibraryLoader.DecodeBase64Text("JgBTAHAAZQBpAGMAaABlAHIAbgA=")
@@ -223,7 +223,7 @@ Partial Public Class frmMain
         'mnuProfilesSaveAs
         '
         Me.mnuProfilesSaveAs.Image = GetPageSaveIcon()
-        Me.mnuProfilesSaveAs.Name = ""
+        Me.mnuProfilesSaveAs.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAFMAQQBWAEUAQQBTAA==")
         Me.mnuProfilesSaveAs.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.mnuProfilesSaveAs.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesSaveAs.Text = NativeLibraryLoader.DecodeBase64Text("UwAmAHAAZQBpAGMAaABlAHIAbgAgAHUAbgB0AGUAcgAuAC4ALgA=")
@@ -231,7 +231,7 @@ Partial Public Class frmMain
         'mnuProfilesRename
         '
         Me.mnuProfilesRename.Image = GetPageUndoIcon()
-        Me.mnuProfilesRename.Name = ""
+        Me.mnuProfilesRename.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAFIARQBOAEEATQBFAA==")
         Me.mnuProfilesRename.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
         Me.mnuProfilesRename.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesRename.Text = NativeLibraryLoader.DecodeBase64Text("JgBVAG0AYgBlAG4AZQBuAG4AZQBuAA==")
@@ -239,7 +239,7 @@ Partial Public Class frmMain
         'mnuProfilesUpdate
         '
         Me.mnuProfilesUpdate.Image = GetPageRefreshIcon()
-        Me.mnuProfilesUpdate.Name = ""
+        Me.mnuProfilesUpdate.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAFUAUABEAEEAVABFAA==")
         Me.mnuProfilesUpdate.ShortcutKeys = System.Windows.Forms.Keys.F5
         Me.mnuProfilesUpdate.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesUpdate.Text = ""
@@ -252,7 +252,7 @@ Partial Public Class frmMain
         'mnuProfilesDelete
         '
         Me.mnuProfilesDelete.Image = GetPageDeleteIcon()
-        Me.mnuProfilesDelete.Name = ""
+        Me.mnuProfilesDelete.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUAUABSAE8ARgBJAEwARQBTAEQARQBMAEUAVABFAA==")
         Me.mnuProfilesDelete.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.Delete), System.Windows.Forms.Keys)
         Me.mnuProfilesDelete.Size = New System.Drawing.Size(279, 22)
         Me.mnuProfilesDelete.Text = NativeLibraryLoader.DecodeBase64Text("TAAmAPYAcwBjAGgAZQBuAA==")
@@ -260,21 +260,22 @@ Partial Public Class frmMain
         'mnuHelp
         '
         Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpHelpTopics, Me.mnuHelpAbout})
-        Me.mnuHelp.Name = ""
+        Me.mnuHelp.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUASABFAEwAUAA=")
         Me.mnuHelp.Size = New System.Drawing.Size(24, 20)
         Me.mnuHelp.Text = ""
         '
         'mnuHelpHelpTopics
         '
         Me.mnuHelpHelpTopics.Image = GetHelpIcon()
-        Me.mnuHelpHelpTopics.Name = ""
+        Me.mnuHelpHelpTopics.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUASABFAEwAUABIAEUATABQAFQATwBQAEkAQwBTAA==")
+        Me.mnuHelpHelpTopics.ShortcutKeys = System.Windows.Forms.Keys.F1
         Me.mnuHelpHelpTopics.Size = New System.Drawing.Size(204, 22)
         Me.mnuHelpHelpTopics.Text = ""
         '
         'mnuHelpAbout
         '
         Me.mnuHelpAbout.Image = GetInformationIcon()
-        Me.mnuHelpAbout.Name = NativeLibraryLoader.DecodeBase64Text("bQBuAHUASABlAGwAcABBAGIAbwB1AHQA")
+        Me.mnuHelpAbout.Name = NativeLibraryLoader.DecodeBase64Text("TQBOAFUASABFAEwAUABBAEIATwBVAFQA")
         Me.mnuHelpAbout.Size = New System.Drawing.Size(204, 22)
         Me.mnuHelpAbout.Text = NativeLibraryLoader.DecodeBase64Text("JgDcAGIAZQByACAAJQBQAFIATwBEAFUAQwBUAF8ATgBBAE0ARQAlAA==")
         '
@@ -298,6 +299,7 @@ Partial Public Class frmMain
         Me.HelpProvider1.SetHelpString(Me.tabPgSmtpSettings, "")
         Me.tabPgSmtpSettings.Location = New System.Drawing.Point(4, 22)
         Me.tabPgSmtpSettings.Name = ""
+        Me.tabPgSmtpSettings.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAFMATQBUAFAAUwBFAFQAVABJAE4ARwBTAA==")
         Me.tabPgSmtpSettings.Padding = New System.Windows.Forms.Padding(3)
         Me.HelpProvider1.SetShowHelp(Me.tabPgSmtpSettings, True)
         Me.tabPgSmtpSettings.Size = New System.Drawing.Size(433, 342)
@@ -310,6 +312,7 @@ Partial Public Class frmMain
         Me.cmdSmtpTestConnection.Enabled = False
         Me.cmdSmtpTestConnection.Location = New System.Drawing.Point(162, 132)
         Me.cmdSmtpTestConnection.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAUwBNAFQAUABUAGUAcwB0AEMAbwBuAG4AZQBjAHQAaQBvAG4A")
+        Me.cmdSmtpTestConnection.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAUwBNAFQAUABUAEUAUwBUAEMATwBOAE4ARQBDAFQASQBPAE4A")
         Me.cmdSmtpTestConnection.Size = New System.Drawing.Size(106, 26)
         Me.cmdSmtpTestConnection.TabIndex = 25
         Me.cmdSmtpTestConnection.Text = ""
@@ -329,6 +332,7 @@ Partial Public Class frmMain
         Me.lblSmtpPassword.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSmtpPassword.Location = New System.Drawing.Point(15, 99)
         Me.lblSmtpPassword.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUwBNAFQAUABQAGEAcwBzAHcAbwByAGQA")
+        Me.lblSmtpPassword.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBNAFQAUABQAEEAUwBTAFcATwBSAEQA")
         Me.lblSmtpPassword.Size = New System.Drawing.Size(141, 32)
         Me.lblSmtpPassword.TabIndex = 23
         Me.lblSmtpPassword.Text = NativeLibraryLoader.DecodeBase64Text("UAJnRUOQrlZ9NT3XiiI5ORyU")
@@ -346,6 +350,7 @@ Partial Public Class frmMain
         Me.lblSmtpUsername.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSmtpUsername.Location = New System.Drawing.Point(15, 67)
         Me.lblSmtpUsername.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUwBNAFQAUABVAHMAZQByAG4AYQBtAGUA")
+        Me.lblSmtpUsername.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBNAFQAUABVAFMARQBSAE4AQQBNAEUA")
         Me.lblSmtpUsername.Size = New System.Drawing.Size(150, 32)
         Me.lblSmtpUsername.TabIndex = 21
         Me.lblSmtpUsername.Text = ""
@@ -363,6 +368,7 @@ Partial Public Class frmMain
         Me.lblSmtpPort.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSmtpPort.Location = New System.Drawing.Point(15, 42)
         Me.lblSmtpPort.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUwBNAFQAUABQAG8AcgB0AA==")
+        Me.lblSmtpPort.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBNAFQAUABQAE8AUgBUAA==")
         Me.lblSmtpPort.Size = New System.Drawing.Size(141, 32)
         Me.lblSmtpPort.TabIndex = 19
         Me.lblSmtpPort.Text = NativeLibraryLoader.DecodeBase64Text("UABvAHIAdAA6AA==")
@@ -380,6 +386,7 @@ Partial Public Class frmMain
         Me.lblSmtpServer.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSmtpServer.Location = New System.Drawing.Point(15, 10)
         Me.lblSmtpServer.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUwBNAFQAUABTAGUAcgB2AGUAcgA=")
+        Me.lblSmtpServer.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBNAFQAUABTAEUAUgBWAEUAUgA=")
         Me.lblSmtpServer.Size = New System.Drawing.Size(141, 32)
         Me.lblSmtpServer.TabIndex = 17
         Me.lblSmtpServer.Text = NativeLibraryLoader.DecodeBase64Text("UwBlAHIAdgBlAHIAOgA=")
@@ -431,6 +438,7 @@ Partial Public Class frmMain
         Me.HelpProvider1.SetHelpString(Me.tabPgEmailSettings, "")
         Me.tabPgEmailSettings.Location = New System.Drawing.Point(4, 22)
         Me.tabPgEmailSettings.Name = ""
+        Me.tabPgEmailSettings.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAEUATQBBAEkATABTAEUAVABUAEkATgBHAFMA")
         Me.tabPgEmailSettings.Padding = New System.Windows.Forms.Padding(3)
         Me.HelpProvider1.SetShowHelp(Me.tabPgEmailSettings, True)
         Me.tabPgEmailSettings.Size = New System.Drawing.Size(433, 342)
@@ -467,6 +475,7 @@ Partial Public Class frmMain
         Me.lblUseBcc2.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblUseBcc2.Location = New System.Drawing.Point(222, 315)
         Me.lblUseBcc2.Name = ""
+        Me.lblUseBcc2.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAVQBTAEUAQgBDAEMAMgA=")
         Me.lblUseBcc2.Size = New System.Drawing.Size(83, 13)
         Me.lblUseBcc2.TabIndex = 22
         Me.lblUseBcc2.Text = NativeLibraryLoader.DecodeBase64Text("RQAtAE0AYQBpAGwALQBBAGQAcgBlAHMAcwBlAG4A")
@@ -476,6 +485,7 @@ Partial Public Class frmMain
         Me.lblUseBcc.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblUseBcc.Location = New System.Drawing.Point(15, 305)
         Me.lblUseBcc.Name = ""
+        Me.lblUseBcc.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAVQBTAEUAQgBDAEMA")
         Me.lblUseBcc.Size = New System.Drawing.Size(141, 32)
         Me.lblUseBcc.TabIndex = 20
         Me.lblUseBcc.Text = ""
@@ -517,6 +527,7 @@ Partial Public Class frmMain
         Me.lblAttachments.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAttachments.Location = New System.Drawing.Point(15, 210)
         Me.lblAttachments.Name = ""
+        Me.lblAttachments.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAQQBUAFQAQQBDAEgATQBFAE4AVABTAA==")
         Me.lblAttachments.Size = New System.Drawing.Size(141, 32)
         Me.lblAttachments.TabIndex = 17
         Me.lblAttachments.Text = ""
@@ -534,6 +545,7 @@ Partial Public Class frmMain
         Me.lblSubject.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSubject.Location = New System.Drawing.Point(17, 170)
         Me.lblSubject.Name = ""
+        Me.lblSubject.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBVAEIASgBFAEMAVAA=")
         Me.lblSubject.Size = New System.Drawing.Size(141, 32)
         Me.lblSubject.TabIndex = 15
         Me.lblSubject.Text = ""
@@ -551,6 +563,7 @@ Partial Public Class frmMain
         Me.lblReplyTo.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblReplyTo.Location = New System.Drawing.Point(15, 138)
         Me.lblReplyTo.Name = NativeLibraryLoader.DecodeBase64Text("TABiAGwAUgBlAHAAbAB5AFQAbwA=")
+        Me.lblReplyTo.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUgBFAFAATABZAFQATwA=")
         Me.lblReplyTo.Size = New System.Drawing.Size(141, 32)
         Me.lblReplyTo.TabIndex = 13
         Me.lblReplyTo.Text = NativeLibraryLoader.DecodeBase64Text("JgBBAG4AdAB3AG8AcgB0AC0AQQBkAHIAZQBzAHMAZQA6AA==")
@@ -568,6 +581,7 @@ Partial Public Class frmMain
         Me.lblSender.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSender.Location = New System.Drawing.Point(14, 106)
         Me.lblSender.Name = ""
+        Me.lblSender.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBFAE4ARABFAFIA")
         Me.lblSender.Size = New System.Drawing.Size(141, 32)
         Me.lblSender.TabIndex = 11
         Me.lblSender.Text = NativeLibraryLoader.DecodeBase64Text("QQBiACYAcwBlAG4AZABlAHIALQBBAGQAcgBlAHMAcwBlADoA")
@@ -596,6 +610,7 @@ Partial Public Class frmMain
         Me.lblSubscriberList.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSubscriberList.Location = New System.Drawing.Point(17, 74)
         Me.lblSubscriberList.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUwB1AGIAcwBjAHIAaQBiAGUAcgBMAGkAcwB0AA==")
+        Me.lblSubscriberList.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUwBVAEIAUwBDAFIASQBCAEUAUgBMAEkAUwBUAA==")
         Me.lblSubscriberList.Size = New System.Drawing.Size(141, 32)
         Me.lblSubscriberList.TabIndex = 8
         Me.lblSubscriberList.Text = NativeLibraryLoader.DecodeBase64Text("JgBBAGIAbwAtAEQAYQB0AGUAaQA6AA==")
@@ -624,6 +639,7 @@ Partial Public Class frmMain
         Me.lblTextBody.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTextBody.Location = New System.Drawing.Point(14, 42)
         Me.lblTextBody.Name = ""
+        Me.lblTextBody.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAVABFAFgAVAA=")
         Me.lblTextBody.Size = New System.Drawing.Size(141, 32)
         Me.lblTextBody.TabIndex = 5
         Me.lblTextBody.Text = NativeLibraryLoader.DecodeBase64Text("JgBUAGUAeAB0AC0ARABhAHQAZQBpADoA")
@@ -652,6 +668,7 @@ Partial Public Class frmMain
         Me.lblHtmlBody.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblHtmlBody.Location = New System.Drawing.Point(15, 10)
         Me.lblHtmlBody.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwASABUAE0ATAA=")
+        Me.lblHtmlBody.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwASABUAE0ATAA=")
         Me.lblHtmlBody.Size = New System.Drawing.Size(141, 32)
         Me.lblHtmlBody.TabIndex = 2
         Me.lblHtmlBody.Text = NativeLibraryLoader.DecodeBase64Text("JgBIAFQATQBMAC0ARABhAHQAZQBpADoA")
@@ -669,6 +686,7 @@ Partial Public Class frmMain
         Me.HelpProvider1.SetHelpString(Me.tabPgPop3Settings, "")
         Me.tabPgPop3Settings.Location = New System.Drawing.Point(4, 22)
         Me.tabPgPop3Settings.Name = ""
+        Me.tabPgPop3Settings.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAFAATwBQADMAUwBFAFQAVABJAE4ARwBTAA==")
         Me.HelpProvider1.SetShowHelp(Me.tabPgPop3Settings, True)
         Me.tabPgPop3Settings.Size = New System.Drawing.Size(433, 342)
         Me.tabPgPop3Settings.TabIndex = 2
@@ -679,6 +697,7 @@ Partial Public Class frmMain
         '
         Me.cmdPop3Receive.Location = New System.Drawing.Point(165, 274)
         Me.cmdPop3Receive.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAUABPAFAAMwBSAGUAYwBlAGkAdgBlAA==")
+        Me.cmdPop3Receive.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAUABPAFAAMwBSAEUAQwBFAEkAVgBFAA==")
         Me.cmdPop3Receive.Size = New System.Drawing.Size(106, 26)
         Me.cmdPop3Receive.TabIndex = 56
         Me.cmdPop3Receive.Text = NativeLibraryLoader.DecodeBase64Text("QQBiAHIAdQBmAGUAbgA=")
@@ -711,6 +730,7 @@ Partial Public Class frmMain
         Me.tabPgPop3Join.Controls.Add(Me.lblPop3JoinAccount)
         Me.tabPgPop3Join.Location = New System.Drawing.Point(4, 22)
         Me.tabPgPop3Join.Name = ""
+        Me.tabPgPop3Join.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAFAATwBQADMASgBPAEkATgA=")
         Me.tabPgPop3Join.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPgPop3Join.Size = New System.Drawing.Size(418, 213)
         Me.tabPgPop3Join.TabIndex = 0
@@ -722,6 +742,7 @@ Partial Public Class frmMain
         Me.cmdPop3JoinTestConnection.Enabled = False
         Me.cmdPop3JoinTestConnection.Location = New System.Drawing.Point(265, 171)
         Me.cmdPop3JoinTestConnection.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAUABPAFAAMwBKAG8AaQBuAFQAZQBzAHQAQwBvAG4AbgBlAGMAdABpAG8AbgA=")
+        Me.cmdPop3JoinTestConnection.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAUABPAFAAMwBKAE8ASQBOAFQARQBTAFQAQwBPAE4ATgBFAEMAVABJAE8ATgA=")
         Me.cmdPop3JoinTestConnection.Size = New System.Drawing.Size(106, 26)
         Me.cmdPop3JoinTestConnection.TabIndex = 53
         Me.cmdPop3JoinTestConnection.Text = ""
@@ -731,6 +752,7 @@ Partial Public Class frmMain
         '
         Me.cmdCopyFromLeave.Location = New System.Drawing.Point(153, 171)
         Me.cmdCopyFromLeave.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAQwBvAHAAeQBGAHIAbwBtAEwAZQBhAHYAZQA=")
+        Me.cmdCopyFromLeave.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAQwBPAFAAWQBGAFIATwBNAEwARQBBAFYARQA=")
         Me.cmdCopyFromLeave.Size = New System.Drawing.Size(106, 26)
         Me.cmdCopyFromLeave.TabIndex = 52
         Me.cmdCopyFromLeave.Text = ""
@@ -748,6 +770,7 @@ Partial Public Class frmMain
         Me.lblPop3JoinSubject.ForeColor = GetControlTextColor()
         Me.lblPop3JoinSubject.Location = New System.Drawing.Point(6, 138)
         Me.lblPop3JoinSubject.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBKAG8AaQBuAFMAdQBiAGoAZQBjAHQA")
+        Me.lblPop3JoinSubject.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBKAE8ASQBOAFMAVQBCAEoARQBDAFQA")
         Me.lblPop3JoinSubject.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3JoinSubject.TabIndex = 39
         Me.lblPop3JoinSubject.Text = NativeLibraryLoader.DecodeBase64Text("QQBuAG0AZQBsAGQAZQAtAEIAZQB0AHIAZQBmAGYAOgA=")
@@ -758,6 +781,7 @@ Partial Public Class frmMain
         Me.lblPop3JoinServer.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPop3JoinServer.Location = New System.Drawing.Point(6, 10)
         Me.lblPop3JoinServer.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBKAG8AaQBuAFMAZQByAHYAZQByAA==")
+        Me.lblPop3JoinServer.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBKAE8ASQBOAFMARQBSAFYARQBSAA==")
         Me.lblPop3JoinServer.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3JoinServer.TabIndex = 25
         Me.lblPop3JoinServer.Text = NativeLibraryLoader.DecodeBase64Text("UwBlAHIAdgBlAHIAOgA=")
@@ -775,6 +799,7 @@ Partial Public Class frmMain
         Me.lblPop3JoinPort.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPop3JoinPort.Location = New System.Drawing.Point(6, 42)
         Me.lblPop3JoinPort.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBKAG8AaQBuAFAAbwByAHQA")
+        Me.lblPop3JoinPort.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBKAE8ASQBOAFAATwBSAFQA")
         Me.lblPop3JoinPort.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3JoinPort.TabIndex = 27
         Me.lblPop3JoinPort.Text = NativeLibraryLoader.DecodeBase64Text("UABvAHIAdAA6AA==")
@@ -793,6 +818,7 @@ Partial Public Class frmMain
         Me.lblPop3JoinPassword.ForeColor = GetControlTextColor()
         Me.lblPop3JoinPassword.Location = New System.Drawing.Point(6, 106)
         Me.lblPop3JoinPassword.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBKAG8AaQBuAFAAYQBzAHMAdwBvAHIAZAA=")
+        Me.lblPop3JoinPassword.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBKAE8ASQBOAFAAQQBTAFMAVwBPAFIARAA=")
         Me.lblPop3JoinPassword.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3JoinPassword.TabIndex = 37
         Me.lblPop3JoinPassword.Text = NativeLibraryLoader.DecodeBase64Text("QQBuAG0AZQBsAGQAZQAtAFAAYQBzAHMAdwBvAHIAdAA6AA==")
@@ -819,6 +845,7 @@ Partial Public Class frmMain
         Me.lblPop3JoinAccount.ForeColor = GetControlTextColor()
         Me.lblPop3JoinAccount.Location = New System.Drawing.Point(6, 74)
         Me.lblPop3JoinAccount.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBKAG8AaQBuAEEAYwBjAG8AdQBuAHQA")
+        Me.lblPop3JoinAccount.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBKAE8ASQBOAEEAQwBDAE8AVQBOAFQA")
         Me.lblPop3JoinAccount.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3JoinAccount.TabIndex = 35
         Me.lblPop3JoinAccount.Text = NativeLibraryLoader.DecodeBase64Text("QQBuAG0AZQBsAGQAZQAtAEsAbwBuAHQAbwA6AA==")
@@ -842,6 +869,7 @@ Partial Public Class frmMain
         Me.tabPgPop3Leave.ForeColor = GetControlTextColor()
         Me.tabPgPop3Leave.Location = New System.Drawing.Point(4, 22)
         Me.tabPgPop3Leave.Name = ""
+        Me.tabPgPop3Leave.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAFAATwBQADMATABFAEEAVgBFAA==")
         Me.tabPgPop3Leave.Padding = New System.Windows.Forms.Padding(3)
         Me.tabPgPop3Leave.Size = New System.Drawing.Size(418, 213)
         Me.tabPgPop3Leave.TabIndex = 1
@@ -853,6 +881,7 @@ Partial Public Class frmMain
         Me.cmdPop3LeaveTestConnection.Enabled = False
         Me.cmdPop3LeaveTestConnection.Location = New System.Drawing.Point(265, 171)
         Me.cmdPop3LeaveTestConnection.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAUABPAFAAMwBMAGUAYQB2AGUAVABlAHMAdABDAG8AbgBuAGUAYwB0AGkAbwBuAA==")
+        Me.cmdPop3LeaveTestConnection.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAUABPAFAAMwBMAEUAQQBWAEUAVABFAFMAVABDAE8ATgBOAEUAQwBUAEkATwBOAA==")
         Me.cmdPop3LeaveTestConnection.Size = New System.Drawing.Size(106, 26)
         Me.cmdPop3LeaveTestConnection.TabIndex = 52
         Me.cmdPop3LeaveTestConnection.Text = ""
@@ -862,6 +891,7 @@ Partial Public Class frmMain
         '
         Me.cmdCopyFromJoin.Location = New System.Drawing.Point(153, 171)
         Me.cmdCopyFromJoin.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAQwBvAHAAeQBGAHIAbwBtAEoAbwBpAG4A")
+        Me.cmdCopyFromJoin.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAQwBPAFAAWQBGAFIATwBNAEoATwBJAE4A")
         Me.cmdCopyFromJoin.Size = New System.Drawing.Size(106, 26)
         Me.cmdCopyFromJoin.TabIndex = 51
         Me.cmdCopyFromJoin.Text = ""
@@ -879,6 +909,7 @@ Partial Public Class frmMain
         Me.lblPop3LeaveAccount.ForeColor = GetControlTextColor()
         Me.lblPop3LeaveAccount.Location = New System.Drawing.Point(6, 74)
         Me.lblPop3LeaveAccount.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBMAGUAYQB2AGUAQQBjAGMAbwB1AG4AdAA=")
+        Me.lblPop3LeaveAccount.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBMAEUAQQBWAEUAQQBDAEMATwBVAE4AVAA=")
         Me.lblPop3LeaveAccount.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3LeaveAccount.TabIndex = 47
         Me.lblPop3LeaveAccount.Text = NativeLibraryLoader.DecodeBase64Text("QQBiAG0AZQBsAGQAZQAtAEsAbwBuAHQAbwA=")
@@ -899,6 +930,7 @@ Partial Public Class frmMain
         Me.lblPop3LeavePassword.ForeColor = GetControlTextColor()
         Me.lblPop3LeavePassword.Location = New System.Drawing.Point(6, 106)
         Me.lblPop3LeavePassword.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBMAGUAYQB2AGUAUABhAHMAcwB3AG8AcgBkAA==")
+        Me.lblPop3LeavePassword.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBMAEUAQQBWAEUAUABBAFMAUwBXAE8AUgBEAA==")
         Me.lblPop3LeavePassword.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3LeavePassword.TabIndex = 49
         Me.lblPop3LeavePassword.Text = NativeLibraryLoader.DecodeBase64Text("QQBiAG0AZQBsAGQAZQAtAFAAYQBzAHMAdwBvAHIAdAA6AA==")
@@ -916,6 +948,7 @@ Partial Public Class frmMain
         Me.lblPop3LeaveSubject.ForeColor = GetControlTextColor()
         Me.lblPop3LeaveSubject.Location = New System.Drawing.Point(6, 138)
         Me.lblPop3LeaveSubject.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBMAGUAYQB2AGUAUwB1AGIAagBlAGMAdAA=")
+        Me.lblPop3LeaveSubject.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBMAEUAQQBWAEUAUwBVAEIASgBFAEMAVAA=")
         Me.lblPop3LeaveSubject.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3LeaveSubject.TabIndex = 45
         Me.lblPop3LeaveSubject.Text = NativeLibraryLoader.DecodeBase64Text("QQBiAG0AZQBsAGQAZQAtAEIAZQB0AHIAZQBmAGYAOgA=")
@@ -926,6 +959,7 @@ Partial Public Class frmMain
         Me.lblPop3LeaveServer.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPop3LeaveServer.Location = New System.Drawing.Point(6, 10)
         Me.lblPop3LeaveServer.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBMAGUAYQB2AGUAUwBlAHIAdgBlAHIA")
+        Me.lblPop3LeaveServer.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBMAEUAQQBWAEUAUwBFAFIAVgBFAFIA")
         Me.lblPop3LeaveServer.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3LeaveServer.TabIndex = 41
         Me.lblPop3LeaveServer.Text = NativeLibraryLoader.DecodeBase64Text("UwBlAHIAdgBlAHIAOgA=")
@@ -943,6 +977,7 @@ Partial Public Class frmMain
         Me.lblPop3LeavePort.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPop3LeavePort.Location = New System.Drawing.Point(6, 42)
         Me.lblPop3LeavePort.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwAUABPAFAAMwBMAGUAYQB2AGUAUABvAHIAdAA=")
+        Me.lblPop3LeavePort.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABPAFAAMwBMAEUAQQBWAEUAUABPAFIAVAA=")
         Me.lblPop3LeavePort.Size = New System.Drawing.Size(141, 32)
         Me.lblPop3LeavePort.TabIndex = 43
         Me.lblPop3LeavePort.Text = NativeLibraryLoader.DecodeBase64Text("UABvAHIAdAA6AA==")
@@ -980,6 +1015,7 @@ Partial Public Class frmMain
         Me.lblInterval.Font = New System.Drawing.Font(NativeLibraryLoader.DecodeBase64Text("TQBpAGMAcgBvAHMAbwBmAHQAIABTAGEAbgBzACAAUwBlAHIAaQBmAA=="), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblInterval.Location = New System.Drawing.Point(18, 250)
         Me.lblInterval.Name = NativeLibraryLoader.DecodeBase64Text("bABiAGwASQBuAHQAZQByAHYAYQBsAA==")
+        Me.lblInterval.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwASQBOAFQARQBSAFYAQQBMAA==")
         Me.lblInterval.Size = New System.Drawing.Size(47, 13)
         Me.lblInterval.TabIndex = 29
         Me.lblInterval.Text = NativeLibraryLoader.DecodeBase64Text("SQBuAHQAZQByAHYAYQBsAGwAOgA=")
@@ -1000,7 +1036,7 @@ Partial Public Class frmMain
         Me.HelpProvider1.SetShowHelp(Me.tabPgAbout, True)
         Me.tabPgAbout.Size = New System.Drawing.Size(433, 342)
         Me.tabPgAbout.TabIndex = 3
-        Me.tabPgAbout.Tag = ""
+        Me.tabPgAbout.Tag = NativeLibraryLoader.DecodeBase64Text("VABBAEIAUABHAEEAQgBPAFUAVAA=")
         Me.tabPgAbout.Text = NativeLibraryLoader.DecodeBase64Text("3ABiAGUAcgAgACUAUABSAE8ARABVAEMAVABfAE4AQQBNAEUAJQA=")
         Me.tabPgAbout.UseVisualStyleBackColor = True
         '
@@ -1029,6 +1065,7 @@ Partial Public Class frmMain
         Me.lblEmailAddress.AutoSize = True
         Me.lblEmailAddress.Location = New System.Drawing.Point(149, 115)
         Me.lblEmailAddress.Name = ""
+        Me.lblEmailAddress.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwARQBNAEEASQBMAEEARABEAFIARQBTAFMA")
         Me.lblEmailAddress.Size = New System.Drawing.Size(126, 13)
         Me.lblEmailAddress.TabIndex = 46
         Me.lblEmailAddress.TabStop = True
@@ -1039,6 +1076,7 @@ Partial Public Class frmMain
         Me.lblEmail.AutoSize = True
         Me.lblEmail.Location = New System.Drawing.Point(114, 115)
         Me.lblEmail.Name = ""
+        Me.lblEmail.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwARQBNAEEASQBMAA==")
         Me.lblEmail.Size = New System.Drawing.Size(39, 13)
         Me.lblEmail.TabIndex = 45
         Me.lblEmail.Text = ""
@@ -1050,7 +1088,7 @@ Partial Public Class frmMain
         Me.lblAddress.Name = ""
         Me.lblAddress.Size = New System.Drawing.Size(204, 65)
         Me.lblAddress.TabIndex = 44
-        Me.lblAddress.Tag = ""
+        Me.lblAddress.Tag = NativeLibraryLoader.DecodeBase64Text("TABCAEwAQQBEAEQAUgBFAFMAUwA=")
         Me.lblAddress.Text = NativeLibraryLoader.DecodeBase64Text("UwBjAGgAcgBlAGkAYgBlAG4AIABTAGkAZQAgAGEAbgA6AA0ACgANAAoATQBhAHIAdABpAG4AIABIAGUAbgBrAGUADQAKAE4AbwByAGQAaABhAHUAcwBlAHIAIABTAHQAcgAuACAAMQA2AA0ACgAxADAANQA4ADkAIABCAGUAcgBsAGkAbgAtAEMAaABhAHIAbABvAHQAdABlAG4AYgB1AHIAZwAsACAARABlAHUAdABzAGMAaABsAGEAbgBkAA==")
         '
         'lblAboutHeadline
@@ -1096,6 +1134,7 @@ Partial Public Class frmMain
         Me.cmdExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdExit.Location = New System.Drawing.Point(336, 3)
         Me.cmdExit.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQARQB4AGkAdAA=")
+        Me.cmdExit.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQARQBYAEkAVAA=")
         Me.cmdExit.Size = New System.Drawing.Size(101, 26)
         Me.cmdExit.TabIndex = 54
         Me.cmdExit.Text = NativeLibraryLoader.DecodeBase64Text("JgBCAGUAZQBuAGQAZQBuAA==")
@@ -1105,6 +1144,7 @@ Partial Public Class frmMain
         '
         Me.cmdSend.Location = New System.Drawing.Point(4, 4)
         Me.cmdSend.Name = NativeLibraryLoader.DecodeBase64Text("YwBtAGQAUwBlAG4AZAA=")
+        Me.cmdSend.Tag = NativeLibraryLoader.DecodeBase64Text("QwBNAEQAUwBFAE4ARAA=")
         Me.cmdSend.Size = New System.Drawing.Size(101, 26)
         Me.cmdSend.TabIndex = 52
         Me.cmdSend.Text = NativeLibraryLoader.DecodeBase64Text("JgBWAGUAcgBzAGUAbgBkAGUAbgA=")

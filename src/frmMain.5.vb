@@ -102,13 +102,13 @@ Partial Public Class frmMain
 
         With RegKey
             .WriteMainRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.Language, Trans.LanguageDefinition2CultureLanguage(.CurrentLanguage, False))
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.HTMLFile, txtEPHtml.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.TextFile, txtEPText.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.EmailList, txtEmailList.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.From, txtFrom.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.HTMLFile, txtHtmlBody.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.TextFile, txtTextBody.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.EmailList, txtSubscriberList.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.From, txtSender.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.ReplyTo, txtReplyTo.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.Subject, txtSubject.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SendEmailsBCC, CLng(cboUseBCC.Text))
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SendEmailsBCC, CLng(afcbUseBcc.Text))
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinServer, txtPOP3JoinServer.Text)
             If Long.TryParse(txtPOP3JoinPort.Text, LValue) = False Then
                 LValue = 110
@@ -116,7 +116,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinPort, LValue)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinAccount, txtPOP3JoinAccount.Text)
             .WriteEncryptedRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinPassword, txtPOP3JoinPassword.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinSubject, txtPOP3LeaveAccount.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinSubject, txtPOP3JoinSubject.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveServer, txtPOP3LeaveServer.Text)
             If Long.TryParse(txtPOP3LeavePort.Text, LValue) = False Then
                 LValue = 110
@@ -124,7 +124,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeavePort, LValue)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveAccount, txtPOP3LeaveAccount.Text)
             .WriteEncryptedRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeavePassword, txtPOP3LeavePassword.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveSubject, txtPOP3LeaveAccount.Text)
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveSubject, txtPOP3LeaveSubject.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SMTPServer, txtSMTPServer.Text)
             If Long.TryParse(txtSMTPPort.Text, LValue) = False Then
                 LValue = 25
@@ -134,8 +134,8 @@ Partial Public Class frmMain
             .WriteEncryptedRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SMTPPassword, txtSMTPPassword.Text)
             .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinBackColor, TabPgPOP3Join.BackColor)
             .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinForeColor, lblPOP3JoinServer.ForeColor)
-            .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinBackColor, TabPgPOP3Leave.BackColor)
-            .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinForeColor, lblPOP3LeaveServer.ForeColor)
+            .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveBackColor, TabPgPOP3Leave.BackColor)
+            .WriteRegColor(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveForeColor, lblPOP3LeaveServer.ForeColor)
             If IsDemoVersion = False Then
                 WriteAttachments()
             End If
@@ -144,7 +144,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
         Dim RPlB As Panel
         Dim RWb As WebBrowser
@@ -177,7 +177,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ReceiveEmails(True)
 
@@ -187,7 +187,7 @@ Partial Public Class frmMain
 
         Dim ProgressBarMax As Integer
 
-        Me.btnSend.Enabled = False
+        Me.cmdSend.Enabled = False
         ProgressBarMax = Me.ProgressBar1.Maximum
         CurrentAction = ActionConstants.Receiving_Emails
         Me.Timer1.Enabled = False
@@ -205,7 +205,7 @@ Partial Public Class frmMain
 
         CurrentAction = ActionConstants.NoAction
         Me.ProgressBar1.Maximum = ProgressBarMax
-        Me.btnSend.Enabled = True
+        Me.cmdSend.Enabled = True
         Me.TabPOP3.Enabled = True
         EnableDisableTimer()
 
@@ -230,8 +230,8 @@ Partial Public Class frmMain
             Try
                 POP3Client = New POP3()
                 FileNumber = FreeFile()
-                FileOpen(FileNumber, Me.txtEmailList.Text, OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite, -1)
-                POP3Client.Connect(Me.txtPOP3JoinServer.Text, Me.txtPOP3JoinAccount.Text, Me.txtPOP3JoinPassword.Text, 110)
+                FileOpen(FileNumber, Me.txtSubscriberList.Text, OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite, -1)
+                POP3Client.Connect(Me.txtPOP3JoinServer.Text, Me.txtPOP3JoinAccount.Text, Me.txtPOP3JoinPassword.Text, CInt(Me.txtPOP3JoinPort.Text))
                 Me.ProgressBar1.Maximum = POP3Client.List.Count
                 For Each ListItem In POP3Client.List
                     Message = POP3Client.Retrieve(ListItem)
@@ -249,6 +249,7 @@ Partial Public Class frmMain
                         Exit For
                     End If
                 Next
+                POP3Client.Disconnect()
                 FileClose(FileNumber)
             Catch ex As Exception
                 If ShowMessage Then

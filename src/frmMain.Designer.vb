@@ -24,8 +24,8 @@ Partial Class frmMain
     Friend WithEvents cmdSubscriberList As System.Windows.Forms.Button
     Friend WithEvents txtSubscriberList As System.Windows.Forms.TextBox
     Friend WithEvents lblSubscriberList As System.Windows.Forms.Label
-    Friend WithEvents cmdText As System.Windows.Forms.Button
-    Friend WithEvents txtText As System.Windows.Forms.TextBox
-    Friend WithEvents lblText As System.Windows.Forms.Label
-    Friend WithEvents cmdHTML As System.Windows.Forms.Button
+    Friend WithEvents cmdTextBody As System.Windows.Forms.Button
+    Friend WithEvents txtTextBody As System.Windows.Forms.TextBox
+    Friend WithEvents lblTextBody As System.Windows.Forms.Label
+    Friend WithEvents cmdHtmlBody As System.Windows.Forms.Button
 End Class
