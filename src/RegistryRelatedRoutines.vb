@@ -125,12 +125,17 @@ Public Class RegistryRelatedRoutines
     ''' </summary>
     Public Function GetProfiles() As String()
         Dim Names As New List(Of String)(Registry.CurrentUser.CreateSubKey(MainKeyName & "\Profiles").GetSubKeyNames)
-        If Not Names.Contains(StandardProfile) Then Names.Insert(0, StandardProfile)
+        If Not ProfileExists(Names, StandardProfile) Then Names.Insert(0, StandardProfile)
         Return Names.ToArray
     End Function
 
+    ' Registry key names ignore case (and Mono keeps them in lower case)
+    Private Shared Function ProfileExists(ByVal Names As IEnumerable(Of String), ByVal Name As String) As Boolean
+        Return Names.Contains(Name, StringComparer.OrdinalIgnoreCase)
+    End Function
+
     Public Function ProfileExists(ByVal Name As String) As Boolean
-        Return Array.IndexOf(GetProfiles, Name) > -1
+        Return ProfileExists(GetProfiles, Name)
     End Function
 
     Public Sub DeleteProfile(ByVal Name As String)

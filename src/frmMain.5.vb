@@ -108,7 +108,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.From, txtSender.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.ReplyTo, txtReplyTo.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.Subject, txtSubject.Text)
-            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SendEmailsBCC, CLng(afcbUseBcc.Text))
+            .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SendEmailsBCC, CLng(Val(afcbUseBcc.Text)))
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinServer, txtPOP3JoinServer.Text)
             If Long.TryParse(txtPOP3JoinPort.Text, LValue) = False Then
                 LValue = 110
