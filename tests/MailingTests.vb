@@ -1,0 +1,86 @@
+Imports SyvoVan
+
+Public Class MailingTests
+
+    <Fact>
+    Public Sub TextBodyIsMadeFromTheHtmlBody()
+        Dim Form As frmMain = StartForm()
+        Dim TextFile As String = Path.ChangeExtension(TempFile("body.html", ""), ".txt")
+
+        Form.txtHtmlBody.Text = TempFile("body.html", "<html><head><title>T</title><style>p {}</style></head>" & vbLf & "<body><p>Fish &amp; chips</p>one<br>two &lt;3&gt;</body></html>")
+        Run(Form, "CreateTextFromHTML", TextFile)
+        Assert.Equal(vbLf & "Fish & chips" & vbCrLf & "one" & vbCrLf & "two <3>", File.ReadAllText(TextFile))
+        Assert.Equal(TextFile, Form.txtTextBody.Text)
+        Form.Close()
+    End Sub
+
+    ' The mails the SMTP server of the test run (aiosmtpd, tests/run) received
+    Private Shared Function ReceivedMails() As String()
+        Return Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SMTP_DIR"), "new")).Select(Function(Name) File.ReadAllText(Name)).ToArray
+    End Function
+
+    Private Shared Function Header(ByVal Mail As String, ByVal Name As String) As String
+        Return Mail.Split({vbCrLf, vbLf}, StringSplitOptions.None).First(Function(Line) Line.StartsWith(Name & ": ", StringComparison.OrdinalIgnoreCase)).Substring(Name.Length + 2)
+    End Function
+
+    Private Shared Function Mailing(ByVal BCC As String) As String()
+        Dim Form As frmMain = StartForm()
+        For Each Name As String In Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SMTP_DIR"), "new"))
+            File.Delete(Name)
+        Next
+        Form.txtSmtpServer.Text = "127.0.0.1"
+        Form.txtSmtpPort.Text = Environment.GetEnvironmentVariable("SMTP_PORT")
+        Form.txtSender.Text = "Sender <sender@example.org>"
+        Form.txtReplyTo.Text = "reply@example.org"
+        Form.txtSubject.Text = "News"
+        Form.txtHtmlBody.Text = TempFile("news.html", "<p>HTML news</p>")
+        Form.txtTextBody.Text = TempFile("news.txt", "Text news")
+        Form.txtSubscriberList.Text = TempFile("list.txt", "Ann <ann@example.org>" & vbCrLf & "bob@example.org" & vbCrLf & vbCrLf & "cat@example.org" & vbCrLf)
+        Form.lvAttachments.Items.Add(TempFile("report.csv", "a;b"))
+        Form.afcbUseBcc.Items.Add(BCC)
+        Form.afcbUseBcc.SelectedItem = BCC
+        Run(Form, "SendEmails", False)
+        Form.Close()
+        Return ReceivedMails()
+    End Function
+
+    <Fact>
+    Public Sub MailingReachesEverySubscriberWithBothBodiesAndTheAttachment()
+        Dim Mails As String() = Mailing("0")
+
+        Assert.Equal({"ann@example.org", "bob@example.org", "cat@example.org"}, Mails.Select(Function(Mail) Header(Mail, "X-RcptTo")).OrderBy(Function(Address) Address))
+        For Each Mail As String In Mails
+            Assert.Contains("sender@example.org", Header(Mail, "From"))
+            Assert.Contains("reply@example.org", Header(Mail, "Reply-To"))
+            Assert.Equal("News", Header(Mail, "Subject"))
+            Assert.Contains("multipart/alternative", Mail)
+            Assert.Contains("Text news", Mail)
+            Assert.Contains("text/html", Mail)
+            Assert.Contains("report.csv", Mail)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BccBatchesHoldAsManySubscribersAsTheBccBoxSays()
+        Dim Mails As String() = Mailing("2")
+
+        Assert.Equal(2, Mails.Length)
+        Assert.Equal({"ann@example.org", "bob@example.org", "cat@example.org", "sender@example.org", "sender@example.org"}, Mails.SelectMany(Function(Mail) Header(Mail, "X-RcptTo").Split(","c)).Select(Function(Address) Address.Trim).OrderBy(Function(Address) Address))
+        Assert.All(Mails, Sub(Mail) Assert.Contains("sender@example.org", Header(Mail, "To")))
+        Assert.All(Mails, Sub(Mail) Assert.DoesNotContain(vbLf & "Bcc:", Mail))
+    End Sub
+
+    <Fact>
+    Public Sub SmtpTestReportsTheServersAnswer()
+        Dim Form As frmMain = StartForm()
+
+        Form.txtSmtpServer.Text = "127.0.0.1"
+        Form.txtSmtpPort.Text = Environment.GetEnvironmentVariable("SMTP_PORT")
+        Assert.True(Form.cmdSmtpTestConnection.Enabled)
+        Assert.Equal("", Run(Form, "TestSMTPConnection"))
+        Form.txtSmtpPort.Text = "1"
+        Assert.NotEqual("", Run(Form, "TestSMTPConnection"))
+        Form.Close()
+    End Sub
+
+End Class
