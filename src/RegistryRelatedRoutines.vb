@@ -79,8 +79,16 @@ Public Class RegistryRelatedRoutines
         Return CStr(Registry.CurrentUser.CreateSubKey(MainKeyName).GetValue(Key.ToString, DefaultValue))
     End Function
 
+    ' Writes one value and saves it at once
+    Private Shared Sub SetValue(ByVal KeyName As String, ByVal Name As String, ByVal Value As Object, ByVal Kind As RegistryValueKind)
+        Using RegKey As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyName)
+            RegKey.SetValue(Name, Value, Kind)
+            RegKey.Flush()
+        End Using
+    End Sub
+
     Public Sub WriteMainRegKeyValue(ByVal Key As RegistryKeyValues, ByVal Value As String)
-        Registry.CurrentUser.CreateSubKey(MainKeyName).SetValue(Key.ToString, Value)
+        SetValue(MainKeyName, Key.ToString, Value, RegistryValueKind.String)
     End Sub
 
     Public Function ReadRegKeyValue(ByVal Key As RegistryKeyValues, ByVal DefaultValue As String) As String
@@ -92,11 +100,11 @@ Public Class RegistryRelatedRoutines
     End Function
 
     Public Sub WriteRegKeyValue(ByVal Key As RegistryKeyValues, ByVal Value As String)
-        Registry.CurrentUser.CreateSubKey(ProfileKeyName).SetValue(Key.ToString, Value)
+        SetValue(ProfileKeyName, Key.ToString, Value, RegistryValueKind.String)
     End Sub
 
     Public Sub WriteRegKeyValue(ByVal Key As RegistryKeyValues, ByVal Value As Long)
-        Registry.CurrentUser.CreateSubKey(ProfileKeyName).SetValue(Key.ToString, Value, RegistryValueKind.QWord)
+        SetValue(ProfileKeyName, Key.ToString, Value, RegistryValueKind.QWord)
     End Sub
 
     ''' <summary>
@@ -147,9 +155,8 @@ Public Class RegistryRelatedRoutines
     ''' </summary>
     Public Sub RenameProfile(ByVal OldName As String, ByVal NewName As String)
         Dim OldKey As RegistryKey = Registry.CurrentUser.CreateSubKey(ProfileKeyName(OldName))
-        Dim NewKey As RegistryKey = Registry.CurrentUser.CreateSubKey(ProfileKeyName(NewName))
         For Each ValueName As String In OldKey.GetValueNames
-            NewKey.SetValue(ValueName, OldKey.GetValue(ValueName), OldKey.GetValueKind(ValueName))
+            SetValue(ProfileKeyName(NewName), ValueName, OldKey.GetValue(ValueName), OldKey.GetValueKind(ValueName))
         Next
         DeleteProfile(OldName)
     End Sub
