@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net.Sockets
-
 ''' <summary>
 ''' A POP3 client (RFC 1939: USER/PASS, LIST, RETR, DELE, QUIT). The client itself, and each
 ''' message it lists or retrieves, is a POP3 object: a listed one carries its number, a

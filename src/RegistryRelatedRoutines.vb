@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports System.Security.Cryptography
-
 ''' <summary>
 ''' Keeps the program's settings in the registry: the main values (language, current profile)
 ''' under the program's key, and each profile's values under Profiles\name.

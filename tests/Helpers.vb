@@ -31,4 +31,25 @@ Module Helpers
         Return FileName
     End Function
 
+    ' Answers the next dialog (file choice or question) the form shows
+    Public Sub WhenDialogShows(ByVal Answer As Action(Of Form))
+        Dim Waiter As New Timer With {.Interval = 100}
+        AddHandler Waiter.Tick, Sub()
+                                    Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open) Open.Modal AndAlso Open.Visible)
+                                    If Dialog Is Nothing Then Exit Sub
+                                    Waiter.Stop()
+                                    Answer(Dialog)
+                                End Sub
+        Waiter.Start()
+    End Sub
+
+    ' Types FileName into the next file dialog and accepts it; Answer then takes the next dialog
+    Public Sub ChooseInFileDialog(ByVal FileName As String, Optional ByVal Answer As Action(Of Form) = Nothing)
+        WhenDialogShows(Sub(Dialog)
+                            Dialog.Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                            If Answer IsNot Nothing Then WhenDialogShows(Answer)
+                            Dialog.AcceptButton.PerformClick()
+                        End Sub)
+    End Sub
+
 End Module

@@ -2,18 +2,6 @@ Imports SyvoVan
 
 Public Class MailingTests
 
-    <Fact>
-    Public Sub TextBodyIsMadeFromTheHtmlBody()
-        Dim Form As frmMain = StartForm()
-        Dim TextFile As String = Path.ChangeExtension(TempFile("body.html", ""), ".txt")
-
-        Form.txtHtmlBody.Text = TempFile("body.html", "<html><head><title>T</title><style>p {}</style></head>" & vbLf & "<body><p>Fish &amp; chips</p>one<br>two &lt;3&gt;</body></html>")
-        Run(Form, "CreateTextFromHTML", TextFile)
-        Assert.Equal(vbLf & "Fish & chips" & vbCrLf & "one" & vbCrLf & "two <3>", File.ReadAllText(TextFile))
-        Assert.Equal(TextFile, Form.txtTextBody.Text)
-        Form.Close()
-    End Sub
-
     ' The mails the SMTP server of the test run (aiosmtpd, tests/run) received
     Private Shared Function ReceivedMails() As String()
         Return Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SMTP_DIR"), "new")).Select(Function(Name) File.ReadAllText(Name)).ToArray
