@@ -150,7 +150,7 @@ Partial Public Class frmMain
         Dim RWb As WebBrowser
 
         RPlB = Panel1
-        RPlB.Size = Me.ClientSize
+        RPlB.Size = New Size(Me.ClientSize.Width, Me.ClientSize.Height - RPlB.Top)
         RPlB = Nothing
 
         RWb = WebBrowser1

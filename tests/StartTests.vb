@@ -16,4 +16,14 @@ Public Class StartTests
         Form.Close()
     End Sub
 
+    <Fact>
+    Public Sub ResizedWindowKeepsItsButtonsInside()
+        Dim Form As frmMain = StartForm()
+
+        Form.ClientSize = New Drawing.Size(900, 600)
+        Application.DoEvents()
+        Assert.Equal(Form.ClientSize.Height, Form.Panel1.Bottom)
+        Form.Close()
+    End Sub
+
 End Class
