@@ -11,7 +11,7 @@ Public Class MailingTests
         Return Mail.Split({vbCrLf, vbLf}, StringSplitOptions.None).First(Function(Line) Line.StartsWith(Name & ": ", StringComparison.OrdinalIgnoreCase)).Substring(Name.Length + 2)
     End Function
 
-    Private Shared Function Mailing(ByVal BCC As String) As String()
+    Private Shared Function Mailing(ByVal BCC As String, Optional ByVal Subscribers As String = "Ann <ann@example.org>" & vbCrLf & "bob@example.org" & vbCrLf & vbCrLf & "cat@example.org" & vbCrLf) As String()
         Dim Form As frmMain = StartForm()
         For Each Name As String In Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SMTP_DIR"), "new"))
             File.Delete(Name)
@@ -23,7 +23,7 @@ Public Class MailingTests
         Form.txtSubject.Text = "News"
         Form.txtHtmlBody.Text = TempFile("news.html", "<p>HTML news</p>")
         Form.txtTextBody.Text = TempFile("news.txt", "Text news")
-        Form.txtSubscriberList.Text = TempFile("list.txt", "Ann <ann@example.org>" & vbCrLf & "bob@example.org" & vbCrLf & vbCrLf & "cat@example.org" & vbCrLf)
+        Form.txtSubscriberList.Text = TempFile("list.txt", Subscribers)
         Form.lvAttachments.Items.Add(TempFile("report.csv", "a;b"))
         Form.afcbUseBcc.Items.Add(BCC)
         Form.afcbUseBcc.SelectedItem = BCC
@@ -56,6 +56,21 @@ Public Class MailingTests
         Assert.Equal({"ann@example.org", "bob@example.org", "cat@example.org", "sender@example.org", "sender@example.org"}, Mails.SelectMany(Function(Mail) Header(Mail, "X-RcptTo").Split(","c)).Select(Function(Address) Address.Trim).OrderBy(Function(Address) Address))
         Assert.All(Mails, Sub(Mail) Assert.Contains("sender@example.org", Header(Mail, "To")))
         Assert.All(Mails, Sub(Mail) Assert.DoesNotContain(vbLf & "Bcc:", Mail))
+    End Sub
+
+    <Fact>
+    Public Sub ClickOnTheProgressLabelCancelsTheSendingAfterAsking()
+        Dim Clicker As New Timer With {.Interval = 300}
+        AddHandler Clicker.Tick, Sub()
+                                     Dim Form As frmMain = Application.OpenForms.OfType(Of frmMain).FirstOrDefault
+                                     If Form Is Nothing OrElse Not Form.ProgressBar1.Visible Then Exit Sub
+                                     Clicker.Stop()
+                                     WhenDialogShows(Sub(Question) Question.AcceptButton.PerformClick())
+                                     Run(Form.lblProgressBar, "OnClick", EventArgs.Empty)
+                                 End Sub
+        Clicker.Start()
+
+        Assert.InRange(Mailing("0", String.Join(vbCrLf, Enumerable.Range(1, 300).Select(Function(Number) "reader" & Number & "@example.org"))).Length, 1, 299)
     End Sub
 
     <Fact>
