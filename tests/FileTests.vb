@@ -41,4 +41,18 @@ Public Class FileTests
         Form.Close()
     End Sub
 
+    <Fact>
+    Public Sub EditWithoutAChosenFileSaysSo()
+        Dim Form As frmMain = StartForm()
+        Dim Message As String = ""
+
+        WhenDialogShows(Sub(Dialog)
+                            Message = Dialog.Text
+                            Dialog.AcceptButton.PerformClick()
+                        End Sub)
+        Form.mnuTextEdit.PerformClick()
+        Assert.Equal(Form.Text, Message)
+        Form.Close()
+    End Sub
+
 End Class

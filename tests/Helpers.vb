@@ -31,25 +31,35 @@ Module Helpers
         Return FileName
     End Function
 
-    ' Answers the next dialog (file choice or question) the form shows
-    Public Sub WhenDialogShows(ByVal Answer As Action(Of Form))
+    ' Answers the next dialog (file choice or question) the form shows until it closes, then
+    ' NextAnswer the dialog after it
+    Public Sub WhenDialogShows(ByVal Answer As Action(Of Form), Optional ByVal NextAnswer As Action(Of Form) = Nothing)
         Dim Waiter As New Timer With {.Interval = 100}
+        Dim Dialog As Form = Nothing
+        Dim Closed As EventHandler = Nothing
+        Closed = Sub()
+                     If Dialog.Visible Then Exit Sub
+                     Waiter.Stop()
+                     RemoveHandler Dialog.VisibleChanged, Closed
+                     If NextAnswer IsNot Nothing Then WhenDialogShows(NextAnswer)
+                 End Sub
         AddHandler Waiter.Tick, Sub()
-                                    Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open) Open.Modal AndAlso Open.Visible)
-                                    If Dialog Is Nothing Then Exit Sub
-                                    Waiter.Stop()
+                                    If Dialog Is Nothing Then
+                                        Dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open) Open.Modal AndAlso Open.Visible)
+                                        If Dialog Is Nothing Then Exit Sub
+                                        AddHandler Dialog.VisibleChanged, Closed
+                                    End If
                                     Answer(Dialog)
                                 End Sub
         Waiter.Start()
     End Sub
 
-    ' Types FileName into the next file dialog and accepts it; Answer then takes the next dialog
-    Public Sub ChooseInFileDialog(ByVal FileName As String, Optional ByVal Answer As Action(Of Form) = Nothing)
+    ' Types FileName into the next file dialog and accepts it; NextAnswer then takes the next dialog
+    Public Sub ChooseInFileDialog(ByVal FileName As String, Optional ByVal NextAnswer As Action(Of Form) = Nothing)
         WhenDialogShows(Sub(Dialog)
                             Dialog.Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
-                            If Answer IsNot Nothing Then WhenDialogShows(Answer)
                             Dialog.AcceptButton.PerformClick()
-                        End Sub)
+                        End Sub, NextAnswer)
     End Sub
 
 End Module
