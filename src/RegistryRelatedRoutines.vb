@@ -72,8 +72,15 @@ Public Class RegistryRelatedRoutines
         End Get
     End Property
 
+    ' Reads one value, DefaultValue where it is not there
+    Private Shared Function GetValue(ByVal KeyName As String, ByVal Name As String, ByVal DefaultValue As Object) As Object
+        Using RegKey As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyName)
+            Return RegKey.GetValue(Name, DefaultValue)
+        End Using
+    End Function
+
     Public Function ReadMainRegKeyValue(ByVal Key As RegistryKeyValues, ByVal DefaultValue As String) As String
-        Return CStr(Registry.CurrentUser.CreateSubKey(MainKeyName).GetValue(Key.ToString, DefaultValue))
+        Return CStr(GetValue(MainKeyName, Key.ToString, DefaultValue))
     End Function
 
     ' Writes one value and saves it at once
@@ -89,11 +96,11 @@ Public Class RegistryRelatedRoutines
     End Sub
 
     Public Function ReadRegKeyValue(ByVal Key As RegistryKeyValues, ByVal DefaultValue As String) As String
-        Return CStr(Registry.CurrentUser.CreateSubKey(ProfileKeyName).GetValue(Key.ToString, DefaultValue))
+        Return CStr(GetValue(ProfileKeyName, Key.ToString, DefaultValue))
     End Function
 
     Public Function ReadRegKeyValue(ByVal Key As RegistryKeyValues, ByVal DefaultValue As Long) As Long
-        Return CLng(Registry.CurrentUser.CreateSubKey(ProfileKeyName).GetValue(Key.ToString, DefaultValue))
+        Return CLng(GetValue(ProfileKeyName, Key.ToString, DefaultValue))
     End Function
 
     Public Sub WriteRegKeyValue(ByVal Key As RegistryKeyValues, ByVal Value As String)
@@ -151,10 +158,11 @@ Public Class RegistryRelatedRoutines
     ''' Moves the values of profile OldName to NewName.
     ''' </summary>
     Public Sub RenameProfile(ByVal OldName As String, ByVal NewName As String)
-        Dim OldKey As RegistryKey = Registry.CurrentUser.CreateSubKey(ProfileKeyName(OldName))
-        For Each ValueName As String In OldKey.GetValueNames
-            SetValue(ProfileKeyName(NewName), ValueName, OldKey.GetValue(ValueName), OldKey.GetValueKind(ValueName))
-        Next
+        Using OldKey As RegistryKey = Registry.CurrentUser.CreateSubKey(ProfileKeyName(OldName))
+            For Each ValueName As String In OldKey.GetValueNames
+                SetValue(ProfileKeyName(NewName), ValueName, OldKey.GetValue(ValueName), OldKey.GetValueKind(ValueName))
+            Next
+        End Using
         DeleteProfile(OldName)
     End Sub
 

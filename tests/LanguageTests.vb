@@ -47,7 +47,7 @@ Public Class LanguageTests
     <Fact>
     Public Sub TranslationReplacesItsPlaceholdersAndKeepsUnknownKeys()
         Dim Table As New Trans(Trans.LanguageDefinitions.DE)
-        Table.GetType.GetField("Translations", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Table)("K") = "'%FILENAME%' - %N%"
+        CType(Field(Table, "Translations"), Dictionary(Of String, String))("K") = "'%FILENAME%' - %N%"
 
         Assert.Equal("'a.txt' - 2", Table.GetTranslation("K", New String() {"%FILENAME%", "a.txt", "%N%", "2"}))
         Assert.Equal("UNKNOWN", Table.GetTranslation("UNKNOWN", New String() {}))
