@@ -72,7 +72,7 @@ Public Class QuotedPrintable
         Dim EncodedFile As FileStream
 
         StReader = New StreamReader(StreamToEncode, Text.Encoding.Default, True, _Buffer_size)
-        EncodedFile = New FileStream(Filename, FileMode.OpenOrCreate, FileAccess.Write)
+        EncodedFile = New FileStream(Filename, FileMode.Create, FileAccess.Write)
         StWriter = New StreamWriter(EncodedFile, Text.Encoding.Default, _Buffer_size)
 
         Line = StReader.ReadLine
@@ -132,7 +132,7 @@ Public Class QuotedPrintable
 
         Do Until Line Is Nothing
 
-            DecodedString.Append(QPDecode(Line.ToCharArray) & vbNewLine)
+            DecodedString.Append(QPDecode(Line.ToCharArray) & If(Line.EndsWith("="), "", vbNewLine))
 
             Line = StReader.ReadLine
 
@@ -174,14 +174,14 @@ Public Class QuotedPrintable
         Dim DecodedFile As FileStream
 
         StReader = New StreamReader(StreamToDecode, Text.Encoding.Default, True, _Buffer_size)
-        DecodedFile = New FileStream(Filename, FileMode.OpenOrCreate, FileAccess.Write)
+        DecodedFile = New FileStream(Filename, FileMode.Create, FileAccess.Write)
         StWriter = New StreamWriter(DecodedFile, Text.Encoding.Default, _Buffer_size)
 
         Line = StReader.ReadLine
 
         Do Until Line Is Nothing
 
-            StWriter.Write(QPDecode(Line.ToCharArray) & vbNewLine)
+            StWriter.Write(QPDecode(Line.ToCharArray) & If(Line.EndsWith("="), "", vbNewLine))
 
             Line = StReader.ReadLine
 
@@ -264,6 +264,11 @@ Public Class QuotedPrintable
 
                 DecodedString.Append(Chars(i))
 
+            ElseIf i + 2 > Chars.Length - 1 Then
+
+                ' a soft line break ends the line; an "=" with one character after it stays
+                If i < Chars.Length - 1 Then DecodedString.Append(Chars(i))
+
             Else
 
                 If CStr(Chars(i + 1)) = "0" Then
@@ -272,7 +277,8 @@ Public Class QuotedPrintable
                     HexCode = CStr(Chars(i + 1)) & CStr(Chars(i + 2))
                 End If
 
-                DecChars = CInt("&H" & HexCode)
+                ' a code that is no hex number gives 0, which stays an "=" below
+                Call Integer.TryParse(HexCode, Globalization.NumberStyles.HexNumber, Nothing, DecChars)
 
                 If HexCode = Hex(DecChars) Then
 

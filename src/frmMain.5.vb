@@ -250,11 +250,12 @@ Partial Public Class frmMain
                     End If
                 Next
                 POP3Client.Disconnect()
-                FileClose(FileNumber)
             Catch ex As Exception
                 If ShowMessage Then
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, NativeLibraryLoader.DecodeBase64Text(""))
                 End If
+            Finally
+                FileClose(FileNumber)
             End Try
 
             If ErrorCount > 0 AndAlso ShowMessage Then

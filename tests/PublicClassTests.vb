@@ -7,6 +7,13 @@ Public Class PublicClassTests
         Assert.Equal("a=3Db=09c" & vbCrLf & "d" & vbCrLf, QuotedPrintable.Encode(("a=b" & vbTab & "c" & vbCrLf & "d").ToCharArray))
         Assert.Equal("a=b" & vbTab & "c", QuotedPrintable.Decode("a=3Db=09c"))
         Assert.Equal("x=y" & vbCrLf, QuotedPrintable.Decode(("x" & QuotedPrintable.Encode("=y".ToCharArray)).ToCharArray))
+        Assert.Equal("soft break=4" & vbCrLf, QuotedPrintable.Decode(("soft =" & vbCrLf & "break=4").ToCharArray))
+        Assert.Equal("a=ZZ", QuotedPrintable.Decode("a=ZZ"))
+        Dim Target As String = TempFile("qp.txt", New String("x"c, 100))
+        QuotedPrintable.Encode("a=b".ToCharArray, Target)
+        Assert.Equal("a=3Db" & vbCrLf, File.ReadAllText(Target))
+        QuotedPrintable.Decode("a=3Db".ToCharArray, Target)
+        Assert.Equal("a=b" & vbCrLf, File.ReadAllText(Target))
     End Sub
 
     <Fact>

@@ -29,6 +29,9 @@ Public Class ReceiveTests
     Public Sub JoinMailsAddAndLeaveMailsRemoveSubscribers()
         Dim Form As frmMain = POP3Form()
         Form.txtSubscriberList.Text = TempFile("list.txt", "old@example.org" & vbCrLf)
+        Form.txtPop3JoinPassword.Text = "wrong"
+        Run(Form, "ReceiveEmails", False)
+        Form.txtPop3JoinPassword.Text = "joinpw"
         Deliver("join", "Ann <ann@example.org>")
         Deliver("join", "bob@example.org")
         Deliver("leave", "Ann Other <ANN@example.org>")
