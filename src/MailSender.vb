@@ -51,7 +51,8 @@ Friend Class MailSender
         smCurClient = smClient
         smCurClient.Credentials = New NetworkCredential(iUsername, iPassword)
         smCurClient.DeliveryMethod = SmtpDeliveryMethod.Network
-        smCurClient.EnableSsl = False
+        ' an account's name and password only go over an encrypted (STARTTLS) connection
+        smCurClient.EnableSsl = iUsername <> ""
         Try
             smCurClient.Send(veMail)
         Catch ex As Exception

@@ -11,13 +11,15 @@ Public Class MailingTests
         Return Mail.Split({vbCrLf, vbLf}, StringSplitOptions.None).First(Function(Line) Line.StartsWith(Name & ": ", StringComparison.OrdinalIgnoreCase)).Substring(Name.Length + 2)
     End Function
 
-    Private Shared Function Mailing(ByVal BCC As String, Optional ByVal Subscribers As String = "Ann <ann@example.org>" & vbCrLf & "bob@example.org" & vbCrLf & vbCrLf & "cat@example.org" & vbCrLf) As String()
+    ' Sends the mailing to the SMTP server, or with an account through the submission server
+    Private Shared Function Mailing(ByVal BCC As String, Optional ByVal Subscribers As String = "Ann <ann@example.org>" & vbCrLf & "bob@example.org" & vbCrLf & vbCrLf & "cat@example.org" & vbCrLf, Optional ByVal Account As String = "") As String()
         Dim Form As frmMain = StartForm()
         For Each Name As String In Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SMTP_DIR"), "new"))
             File.Delete(Name)
         Next
         Form.txtSmtpServer.Text = "127.0.0.1"
         Form.txtSmtpPort.Text = Environment.GetEnvironmentVariable("SMTP_PORT")
+        If Account <> "" Then SubmissionAccount(Form, Account)
         Form.txtSender.Text = "Sender <sender@example.org>"
         Form.txtReplyTo.Text = "reply@example.org"
         Form.txtSubject.Text = "News"
@@ -31,6 +33,13 @@ Public Class MailingTests
         Form.Close()
         Return ReceivedMails()
     End Function
+
+    Private Shared Sub SubmissionAccount(ByVal Form As frmMain, ByVal Account As String)
+        Form.txtSmtpServer.Text = Environment.GetEnvironmentVariable("SUBMISSION_HOST")
+        Form.txtSmtpPort.Text = Environment.GetEnvironmentVariable("SUBMISSION_PORT")
+        Form.txtSmtpUserName.Text = Account
+        Form.txtSmtpPassword.Text = Account & "pw"
+    End Sub
 
     <Fact>
     Public Sub MailingReachesEverySubscriberWithBothBodiesAndTheAttachment()
@@ -46,6 +55,7 @@ Public Class MailingTests
             Assert.Contains("text/html", Mail)
             Assert.Contains("report.csv", Mail)
         Next
+        Assert.Equal(3, Mailing("0", Account:="join").Length)
     End Sub
 
     <Fact>
@@ -83,6 +93,8 @@ Public Class MailingTests
         Assert.Equal("", Run(Form, "TestSMTPConnection"))
         Form.txtSmtpPort.Text = "1"
         Assert.NotEqual("", Run(Form, "TestSMTPConnection"))
+        SubmissionAccount(Form, "join")
+        Assert.Equal("", Run(Form, "TestSMTPConnection"))
         Form.Close()
     End Sub
 
