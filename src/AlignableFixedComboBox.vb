@@ -50,6 +50,7 @@ Public Class AlignableFixedComboBox
                     ' of the drawing area:
                     e.Graphics.DrawString(itemText, Me.Font, focus.Brush, e.Bounds.Left + e.Bounds.Width - textWidth, e.Bounds.Top)
             End Select
+            focus.Dispose()
             e.DrawFocusRectangle()
         End If
     End Sub
@@ -69,6 +70,7 @@ Public Class AlignableFixedComboBox
             Case HorizontalAlignment.Center
                 e.Graphics.DrawString(Me.Text, Me.Font, focus.Brush, e.ClipRectangle.Width / 2.0F - textWidth / 2.0F, 0) ' This will paint the text at the center of the control.
         End Select
+        focus.Dispose()
     End Sub
 End Class
 

@@ -23,7 +23,7 @@ Public Class ConstantsAndVariables
                     bEnglish = FileIO.FileSystem.FileExists(FileIO.FileSystem.CombinePath(sFolder, sRetVal))
                 End If
                 If Not bEnglish Then
-                    aryFileInfo = New DirectoryInfo(sFolder).GetFiles("", SearchOption.TopDirectoryOnly)
+                    aryFileInfo = New DirectoryInfo(sFolder).GetFiles("*.CHM", SearchOption.TopDirectoryOnly)
                     If UBound(aryFileInfo, 1) > -1 Then
                         sRetVal = aryFileInfo(0).FullName
                     Else

@@ -19,7 +19,10 @@ Class GetResources
         strm = GetStream(FileName)
         ' A missing resource gives a blank 1x1 bitmap, so callers never receive Nothing here.
         If IsNothing(strm) Then Return New Bitmap(1, 1)
-        img = Image.FromStream(strm)
+        ' Image.FromStream needs its stream as long as the image lives: a copy is kept instead
+        Using Loaded As Image = Image.FromStream(strm)
+            img = New Bitmap(Loaded)
+        End Using
         Try
             strm.Close()
         Catch ex As Exception

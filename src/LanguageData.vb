@@ -30,8 +30,8 @@ Public NotInheritable Class LanguageData
         TxT = "" : TextString = "" : PString = "" : CountryName = "" : NativeCName = ""
         ' Get count of specific cultures -- these are all the cultures that have a language and a country info associated to them
         nCultureCount = Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures).Length
-        ReDim CLD(nCultureCount)
-        For Q = 0 To nCultureCount
+        ReDim CLD(nCultureCount - 1)
+        For Q = 0 To nCultureCount - 1
             CLD(Q) = New CountryLanguageData
         Next Q
         Q = 0
@@ -41,6 +41,7 @@ Public NotInheritable Class LanguageData
             JALTAZO_CultureInfo = SpecificCountry
             TextString = JALTAZO_CultureInfo.EnglishName
             PString = JALTAZO_CultureInfo.NativeName
+            CountryName = "" : NativeCName = ""
             ParenthesisPos = InStr(TextString, " (")
             If ParenthesisPos > 0 Then
                 ' There is a parenthesis -- split language and country names

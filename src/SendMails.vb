@@ -22,9 +22,12 @@ Public Class SendMails
     '''     Adds an e-mail to the queue to be sent
     ''' </summary>
     Public Sub AddNewMail(ByVal Mail As MailMessage, ByVal ServerName As String, ByVal Port As Integer, ByVal Username As String, ByVal Password As String)
-        vTotalMails += 1
-        q.Enqueue(New MailSender(Mail, ServerName, Port, Username, Password))
-        Call ManageQueue()
+        ' the queue and the counts are shared with the finishing senders, one thread at a time
+        SyncLock q
+            vTotalMails += 1
+            q.Enqueue(New MailSender(Mail, ServerName, Port, Username, Password))
+            Call ManageQueue()
+        End SyncLock
     End Sub
     ''' <summary>
     '''     Number of mails that have been sent
@@ -81,9 +84,11 @@ Public Class SendMails
     '''     of running threads
     ''' </summary>
     Private Sub ThreadFinished(ByVal sender As MailSender)
-        vCompletedMails += 1
-        If sender.Error IsNot Nothing Then vErrors.Add(sender.Error.Message)
-        n = n - 1
-        Call ManageQueue()
+        SyncLock q
+            vCompletedMails += 1
+            If sender.Error IsNot Nothing Then vErrors.Add(sender.Error.Message)
+            n = n - 1
+            Call ManageQueue()
+        End SyncLock
     End Sub
 End Class

@@ -230,6 +230,10 @@ Partial Public Class frmMain
             Try
                 POP3Client = New POP3()
                 FileNumber = FreeFile()
+                ' a last line without a line break gets one, so that each address is added on a line of its own
+                If File.Exists(Me.txtSubscriberList.Text) AndAlso FileLen(Me.txtSubscriberList.Text) > 0 AndAlso Not File.ReadAllText(Me.txtSubscriberList.Text).EndsWith(vbLf) Then
+                    File.AppendAllText(Me.txtSubscriberList.Text, vbCrLf)
+                End If
                 FileOpen(FileNumber, Me.txtSubscriberList.Text, OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite, -1)
                 POP3Client.Connect(Me.txtPOP3JoinServer.Text, Me.txtPOP3JoinAccount.Text, Me.txtPOP3JoinPassword.Text, CInt(Me.txtPOP3JoinPort.Text))
                 Me.ProgressBar1.Maximum = POP3Client.List.Count

@@ -28,10 +28,11 @@ Public Class ReceiveTests
     <Fact>
     Public Sub JoinMailsAddAndLeaveMailsRemoveSubscribers()
         Dim Form As frmMain = POP3Form()
-        Form.txtSubscriberList.Text = TempFile("list.txt", "old@example.org" & vbCrLf)
+        Form.txtSubscriberList.Text = TempFile("list.txt", "")
         Form.txtPop3JoinPassword.Text = "wrong"
         Run(Form, "ReceiveEmails", False)
         Form.txtPop3JoinPassword.Text = "joinpw"
+        File.WriteAllText(Form.txtSubscriberList.Text, "old@example.org")
         Deliver("join", "Ann <ann@example.org>")
         Deliver("join", "bob@example.org")
         Deliver("leave", "Ann Other <ANN@example.org>")
