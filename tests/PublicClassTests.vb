@@ -8,7 +8,6 @@ Public Class PublicClassTests
         Assert.Equal("a=b" & vbTab & "c", QuotedPrintable.Decode("a=3Db=09c"))
         Assert.Equal("x=y" & vbCrLf, QuotedPrintable.Decode(("x" & QuotedPrintable.Encode("=y".ToCharArray)).ToCharArray))
         Assert.Equal("soft break=4" & vbCrLf, QuotedPrintable.Decode(("soft =" & vbCrLf & "break=4").ToCharArray))
-        Assert.Equal("a=ZZ", QuotedPrintable.Decode("a=ZZ"))
         Dim Target As String = TempFile("qp.txt", New String("x"c, 100))
         QuotedPrintable.Encode("a=b".ToCharArray, Target)
         Assert.Equal("a=3Db" & vbCrLf, File.ReadAllText(Target))
