@@ -34,7 +34,7 @@ Public Class LanguageTests
         Form.Close()
     End Sub
 
-    ' The obfuscated Load* methods must add the same keys as the plain ones, each once
+    ' The Load* methods that walk through states must add the same keys as the plain ones, each once
     <Fact>
     Public Sub EveryTableHoldsTheSameKeys()
         Dim German As Dictionary(Of String, String) = CType(Field(New Trans(Trans.LanguageDefinitions.DE), "Translations"), Dictionary(Of String, String))
