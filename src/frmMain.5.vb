@@ -1,10 +1,6 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-#End Region
-
     Private Function GetOption(ByVal ThisOption As String, ByVal HasValue As Boolean) As String
 
         Dim Commandline As String
@@ -42,43 +38,43 @@ Partial Public Class frmMain
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.Button)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String))
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String))
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.Label, Optional ByVal TextToAdd As String = "")
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String)) + TextToAdd
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String)) + TextToAdd
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.RadioButton)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String))
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String))
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.TextBox)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String))
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String))
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.TabPage)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String))
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String))
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As System.Windows.Forms.LinkLabel)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(CType(Ctl.Tag, String))
+        Ctl.Text = Translation.GetTranslation(CType(Ctl.Tag, String))
 
     End Sub
 
     Private Sub TranslateMe(ByRef Ctl As ToolStripMenuItem)
 
-        Ctl.Text = CType(Translation, Trans).GetTranslation(Ctl.Name)
+        Ctl.Text = Translation.GetTranslation(Ctl.Name)
 
     End Sub
 
@@ -97,10 +93,8 @@ Partial Public Class frmMain
     Private Sub WriteRegKeyValues()
 
         Dim LValue As Long
-        Dim RegKey As RegistryRelatedRoutines
-        RegKey = RegistryRelated
 
-        With RegKey
+        With RegistryRelated
             .WriteMainRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.Language, Trans.LanguageDefinition2CultureLanguage(.CurrentLanguage, False))
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.HTMLFile, txtHtmlBody.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.TextFile, txtTextBody.Text)
@@ -111,7 +105,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SendEmailsBCC, CLng(Val(afcbUseBcc.Text)))
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinServer, txtPOP3JoinServer.Text)
             If Long.TryParse(txtPOP3JoinPort.Text, LValue) = False Then
-                LValue = 110
+                LValue = ConstantsAndVariables.DefaultPOP3Port
             End If
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinPort, LValue)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinAccount, txtPOP3JoinAccount.Text)
@@ -119,7 +113,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3JoinSubject, txtPOP3JoinSubject.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveServer, txtPOP3LeaveServer.Text)
             If Long.TryParse(txtPOP3LeavePort.Text, LValue) = False Then
-                LValue = 110
+                LValue = ConstantsAndVariables.DefaultPOP3Port
             End If
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeavePort, LValue)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveAccount, txtPOP3LeaveAccount.Text)
@@ -127,7 +121,7 @@ Partial Public Class frmMain
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.POP3LeaveSubject, txtPOP3LeaveSubject.Text)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SMTPServer, txtSMTPServer.Text)
             If Long.TryParse(txtSMTPPort.Text, LValue) = False Then
-                LValue = 25
+                LValue = ConstantsAndVariables.DefaultSMTPPort
             End If
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SMTPPort, LValue)
             .WriteRegKeyValue(RegistryRelatedRoutines.RegistryKeyValues.SMTPUsername, txtSMTPUsername.Text)
@@ -140,23 +134,15 @@ Partial Public Class frmMain
                 WriteAttachments()
             End If
         End With
-        RegKey = Nothing
 
     End Sub
 
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
-        Dim RPlB As Panel
-        Dim RWb As WebBrowser
+        Panel1.Size = New Size(Me.ClientSize.Width, Me.ClientSize.Height - Panel1.Top)
 
-        RPlB = Panel1
-        RPlB.Size = New Size(Me.ClientSize.Width, Me.ClientSize.Height - RPlB.Top)
-        RPlB = Nothing
-
-        RWb = WebBrowser1
-        RWb.Width = Me.ClientSize.Width - RWb.Left - 10
-        RWb.Height = Me.ClientSize.Height - 2 * RWb.Top
-        RWb = Nothing
+        WebBrowser1.Width = Me.ClientSize.Width - WebBrowser1.Left - 10
+        WebBrowser1.Height = Me.ClientSize.Height - 2 * WebBrowser1.Top
 
     End Sub
 
@@ -221,9 +207,9 @@ Partial Public Class frmMain
         Dim EMail As POP3.EMail
         Dim Address As System.Net.Mail.MailAddress
 
-        Me.lblProgressBar.Text = CType(Translation, Trans).GetTranslation(NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABSAE8ARwBSAEUAUwBTAEIAQQBSAC0AUgBFAEMARQBJAFYARQAtAEoATwBJAE4A")) & _
+        Me.lblProgressBar.Text = Translation.GetTranslation(NativeLibraryLoader.DecodeBase64Text("TABCAEwAUABSAE8ARwBSAEUAUwBTAEIAQQBSAC0AUgBFAEMARQBJAFYARQAtAEoATwBJAE4A")) & _
             NativeLibraryLoader.DecodeBase64Text("IAA=") & _
-            CType(Translation, Trans).GetTranslation(NativeLibraryLoader.DecodeBase64Text("QwBMAEkAQwBLAC0AVABPAC0AQwBBAE4AQwBFAEwA"))
+            Translation.GetTranslation(NativeLibraryLoader.DecodeBase64Text("QwBMAEkAQwBLAC0AVABPAC0AQwBBAE4AQwBFAEwA"))
         Me.ProgressBar1.Value = 0
 
         If CurrentAction = ActionConstants.Receiving_Emails Then
@@ -263,7 +249,7 @@ Partial Public Class frmMain
             End Try
 
             If ErrorCount > 0 AndAlso ShowMessage Then
-                MsgBox(CType(Translation, Trans).GetTranslation(NativeLibraryLoader.DecodeBase64Text("RQBSAFIATwBSAC0AUgBFAEEARABJAE4ARwAtAEUATQBBAEkATAAtAEEARABEAFIARQBTAFMA")), MsgBoxStyle.Exclamation, Me.Text)
+                MsgBox(Translation.GetTranslation(NativeLibraryLoader.DecodeBase64Text("RQBSAFIATwBSAC0AUgBFAEEARABJAE4ARwAtAEUATQBBAEkATAAtAEEARABEAFIARQBTAFMA")), MsgBoxStyle.Exclamation, Me.Text)
             End If
         End If
 
