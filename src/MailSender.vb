@@ -5,8 +5,8 @@ Imports System.Net
 Friend Class MailSender
     Public Event Finish(ByVal sender As MailSender)
 
-    Private Shared n0 As Integer
-    Private n1 As Integer
+    Private Shared SenderCount As Integer
+    Private vID As Integer
     Private sc As SynchronizationContext
     Private veMail As MailMessage
     Private iServername As String
@@ -15,8 +15,8 @@ Friend Class MailSender
     Private iPassword As String
     Private vError As Exception
     Sub New(ByVal Mail As MailMessage, ByVal ServerName As String, ByVal Port As Integer, ByVal Username As String, ByVal Password As String)
-        n0 += 1
-        n1 = n0
+        SenderCount += 1
+        vID = SenderCount
         veMail = Mail
         iServername = ServerName
         iPort = Port
@@ -26,7 +26,7 @@ Friend Class MailSender
     End Sub
     ReadOnly Property ID As String
         Get
-            Return n1.ToString
+            Return vID.ToString
         End Get
     End Property
     ReadOnly Property Email As MailMessage
@@ -43,22 +43,19 @@ Friend Class MailSender
         End Get
     End Property
     Sub Work()
-        Dim smCurClient As SmtpClient
         Dim smClient As SmtpClient
 
         Thread.Sleep(2000)
         smClient = New SmtpClient(iServername, iPort)
-        smCurClient = smClient
-        smCurClient.Credentials = New NetworkCredential(iUsername, iPassword)
-        smCurClient.DeliveryMethod = SmtpDeliveryMethod.Network
+        smClient.Credentials = New NetworkCredential(iUsername, iPassword)
+        smClient.DeliveryMethod = SmtpDeliveryMethod.Network
         ' an account's name and password only go over an encrypted (STARTTLS) connection
-        smCurClient.EnableSsl = iUsername <> ""
+        smClient.EnableSsl = iUsername <> ""
         Try
-            smCurClient.Send(veMail)
+            smClient.Send(veMail)
         Catch ex As Exception
             vError = ex
         End Try
-        smCurClient = Nothing
         sc.Post(AddressOf OnFinish, Nothing)
     End Sub
     Private Sub OnFinish(ByVal state As Object)

@@ -5,9 +5,9 @@ Public Class SendMails
     ' number of threads to use
     Private ReadOnly NUMBER_OF_THREADS As Integer
     'Storage for the mails
-    Private q As Queue(Of MailSender)
+    Private MailQueue As Queue(Of MailSender)
     'Number of threads being used at the moment
-    Private n As Integer
+    Private ThreadsInUse As Integer
     'total number of mails being handled
     Private vTotalMails As Decimal
     'number of completed mails
@@ -16,16 +16,16 @@ Public Class SendMails
     Private vErrors As New List(Of String)
     Public Sub New(ByVal Threads As Integer)
         NUMBER_OF_THREADS = Threads
-        q = New Queue(Of MailSender)
+        MailQueue = New Queue(Of MailSender)
     End Sub
     ''' <summary>
     '''     Adds an e-mail to the queue to be sent
     ''' </summary>
     Public Sub AddNewMail(ByVal Mail As MailMessage, ByVal ServerName As String, ByVal Port As Integer, ByVal Username As String, ByVal Password As String)
         ' the queue and the counts are shared with the finishing senders, one thread at a time
-        SyncLock q
+        SyncLock MailQueue
             vTotalMails += 1
-            q.Enqueue(New MailSender(Mail, ServerName, Port, Username, Password))
+            MailQueue.Enqueue(New MailSender(Mail, ServerName, Port, Username, Password))
             Call ManageQueue()
         End SyncLock
     End Sub
@@ -67,11 +67,11 @@ Public Class SendMails
     ''' </summary>
     Private Sub ManageQueue()
         Dim Mailer As MailSender
-        If n >= NUMBER_OF_THREADS Or q.Count <= 0 Then Exit Sub
+        If ThreadsInUse >= NUMBER_OF_THREADS Or MailQueue.Count <= 0 Then Exit Sub
         ' keep track of the number of open threads
-        n += 1
+        ThreadsInUse += 1
         ' get the next item
-        Mailer = q.Dequeue
+        Mailer = MailQueue.Dequeue
         ' handle the finish event
         AddHandler Mailer.Finish, AddressOf ThreadFinished
         ' create a new thread and assign it the mail sender
@@ -84,10 +84,10 @@ Public Class SendMails
     '''     of running threads
     ''' </summary>
     Private Sub ThreadFinished(ByVal sender As MailSender)
-        SyncLock q
+        SyncLock MailQueue
             vCompletedMails += 1
             If sender.Error IsNot Nothing Then vErrors.Add(sender.Error.Message)
-            n = n - 1
+            ThreadsInUse = ThreadsInUse - 1
             Call ManageQueue()
         End SyncLock
     End Sub
