@@ -27,7 +27,6 @@ Public NotInheritable Class AboutAndLicense
         If v.Revision > 0 Then
             returnString = returnString & "." & v.Revision.ToString()
         End If
-        v = Nothing
         Return returnString
     End Function
 

@@ -46,7 +46,6 @@ Partial Public Class frmMain
         ' *** Preparation, preparing the list of available menu items
 
         TotalLanguages = UBound(InstalledLanguages)
-        ' UBound gives the last index, so this array holds one entry per installed language.
         ReDim MenuLanguageDefList(TotalLanguages)
 
         For i = 0 To TotalLanguages
@@ -82,7 +81,6 @@ Partial Public Class frmMain
                                 sLabeltext &= NativeLibraryLoader.DecodeBase64Text("IAAtACAA") & CurrentMenuLanguage.MenuString
                                 Exit For
                             End If
-                            CurrentMenuLanguage = Nothing
                         Next
                     End If
 

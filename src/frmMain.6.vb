@@ -4,9 +4,6 @@ Partial Public Class frmMain
 #Region " Variables "
 
     Private Enum ActionConstants As Byte
-        ''' <summary>
-        ''' Zero is the default, so an unset ActionConstants field reads NoAction.
-        ''' </summary>
         NoAction = 0
         Sending_Emails = 1
         Receiving_Emails = 2
