@@ -20,14 +20,14 @@ Public NotInheritable Class LanguageData
     ''' </summary>
     Private Shared Sub FillArray()
         ' Declare method variables
-        Dim JALTAZO_CultureInfo As Globalization.CultureInfo, TextString, PString As String, ParenthesisPos, Q, nCultureCount As Integer
+        Dim JALTAZO_CultureInfo As Globalization.CultureInfo, TextString, NativeString As String, ParenthesisPos, Q, nCultureCount As Integer
         Dim CountryName, NativeCName As String
-        Dim TxT As String
-        Dim TL As Integer
+        Dim CountryCode As String
+        Dim DashPos As Integer
         ' This array will hold only the specific cultures.
         Dim SpecificCulture As Globalization.CultureInfo()
         Q = 0
-        TxT = "" : TextString = "" : PString = "" : CountryName = "" : NativeCName = ""
+        CountryCode = "" : TextString = "" : NativeString = "" : CountryName = "" : NativeCName = ""
         ' Get count of specific cultures -- these are all the cultures that have a language and a country info associated to them
         nCultureCount = Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures).Length
         ReDim CLD(nCultureCount - 1)
@@ -40,7 +40,7 @@ Public NotInheritable Class LanguageData
         For Each SpecificCountry As Globalization.CultureInfo In SpecificCulture
             JALTAZO_CultureInfo = SpecificCountry
             TextString = JALTAZO_CultureInfo.EnglishName
-            PString = JALTAZO_CultureInfo.NativeName
+            NativeString = JALTAZO_CultureInfo.NativeName
             CountryName = "" : NativeCName = ""
             ParenthesisPos = InStr(TextString, " (")
             If ParenthesisPos > 0 Then
@@ -48,14 +48,14 @@ Public NotInheritable Class LanguageData
                 CountryName = Mid(TextString, ParenthesisPos + 2, TextString.Length - ParenthesisPos - 2)
                 TextString = Left(TextString, ParenthesisPos - 1)
             End If
-            ParenthesisPos = InStr(PString, " (")
+            ParenthesisPos = InStr(NativeString, " (")
             If ParenthesisPos > 0 Then
                 ' There is a parenthesis -- split language and country names
-                NativeCName = Mid(PString, ParenthesisPos + 2, PString.Length - ParenthesisPos - 2)
-                PString = Left(PString, ParenthesisPos - 1)
+                NativeCName = Mid(NativeString, ParenthesisPos + 2, NativeString.Length - ParenthesisPos - 2)
+                NativeString = Left(NativeString, ParenthesisPos - 1)
             End If
             CLD(Q).EnglishLanguageName = TextString
-            CLD(Q).NativeLanguageName = PString
+            CLD(Q).NativeLanguageName = NativeString
             CLD(Q).EnglishCountryName = CountryName
             CLD(Q).NativeCountryName = NativeCName
             ' Populate language information into the array
@@ -69,14 +69,14 @@ Public NotInheritable Class LanguageData
             End If
             CLD(Q).Culture = JALTAZO_CultureInfo.Name.ToUpper
             ' Get country's ISO code (2 letters)
-            TxT = JALTAZO_CultureInfo.Name
-            TL = InStr(TxT, "-")
-            If TL > 0 Then
-                TxT = Right(TxT, TxT.Length - TL)
-                If TxT.Length > 2 Then
-                    TxT = Left(TxT, 2)
+            CountryCode = JALTAZO_CultureInfo.Name
+            DashPos = InStr(CountryCode, "-")
+            If DashPos > 0 Then
+                CountryCode = Right(CountryCode, CountryCode.Length - DashPos)
+                If CountryCode.Length > 2 Then
+                    CountryCode = Left(CountryCode, 2)
                 End If
-                CLD(Q).CountryISOcode = TxT
+                CLD(Q).CountryISOcode = CountryCode
             Else
                 ' There is no '-' in the string
                 CLD(Q).CountryISOcode = ""

@@ -18,7 +18,7 @@ Partial Class frmMain
     Friend WithEvents txtSubject As System.Windows.Forms.TextBox
     Friend WithEvents lblSubject As System.Windows.Forms.Label
     Friend WithEvents txtReplyTo As System.Windows.Forms.TextBox
-    Friend WithEvents LblReplyTo As System.Windows.Forms.Label
+    Friend WithEvents lblReplyTo As System.Windows.Forms.Label
     Friend WithEvents txtSender As System.Windows.Forms.TextBox
     Friend WithEvents lblSender As System.Windows.Forms.Label
     Friend WithEvents cmdSubscriberList As System.Windows.Forms.Button
